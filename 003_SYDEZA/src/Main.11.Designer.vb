@@ -1,0 +1,55 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Objeto_Llevada_Al_Inicio As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Objeto_Llave As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Objeto_Femenino As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Objeto_En_Todas_Partes As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Objeto_Ubicuo As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Objeto_Interruptor_OFF As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Objeto_Interruptor_ON As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Objeto_Cogido As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Objeto_Portable As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Objeto_Fijo_En_El_Sitio As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Objeto_Empujable As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_Sinónimos As System.Windows.Forms.Button
+    Friend WithEvents lbl_Objeto_Apariencia_Inicial As System.Windows.Forms.Label
+    Friend WithEvents txt_Objeto_Apariencia_Inicial As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Nombre_Impreso_Objeto As System.Windows.Forms.Label
+    Friend WithEvents txt_Nombre_Impreso_Objeto As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Objeto_Apariencia_Una_Vez_Examinado As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Objeto_Apariencia_Una_Vez_Examinado As System.Windows.Forms.Label
+    Friend WithEvents btn_Ver_Texto As System.Windows.Forms.Button
+    Friend WithEvents txt_Objeto_Descripción_Inicial As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Objeto_Descripción_Inicial As System.Windows.Forms.Label
+    Friend WithEvents txt_Objeto_Instead_Switching_Off As System.Windows.Forms.TextBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Puerta_Que_Abre_La_LLave As System.Windows.Forms.Label
+    Friend WithEvents txt_Objeto_Capacidad_De_Carga As System.Windows.Forms.TextBox
+    Friend WithEvents btn_Ver_Texto_Opciones_Inicio As System.Windows.Forms.Button
+    Friend WithEvents TabMAPA As System.Windows.Forms.TabPage
+    Friend WithEvents btn_VER_TEXTO_MAPA As System.Windows.Forms.Button
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents btn_FUENTE_MAPA As System.Windows.Forms.Button
+    Friend WithEvents lbl_FUENTE_MAPA As System.Windows.Forms.Label
+    Friend WithEvents gbx_TITULO_DEL_MAPA As System.Windows.Forms.GroupBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox13 As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_FUENTE_DEL_TÍTULO As System.Windows.Forms.Label
+    Friend WithEvents btn_FUENTE_DEL_TÍTULO As System.Windows.Forms.Button
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox20 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+End Class

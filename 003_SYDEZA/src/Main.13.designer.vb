@@ -1,0 +1,56 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rtxt_Banner_Text As System.Windows.Forms.RichTextBox
+    Friend WithEvents chk_Banner_text As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbo_Status_Line_Right_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Status_Line_Right_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Status_Line_Right_1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Status_Line_Left_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Status_Line_Left_2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Status_Line_Left_1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripObjetos As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ContextMenuStripCrearNuevoObjeto As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CrearNuevoObjetoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cbo_PUERTA_CON_LLAVE As System.Windows.Forms.ComboBox
+    Friend WithEvents pic_CERRADO_CON_LLAVE As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_TRANSPARENTE As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_CONTENEDOR As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_UBICUO As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_INTERRUPTOROFF As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_INTERRUPTORON As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_LUMINOSO As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_COGIDO As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_PORTABLE As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_FIJO_EN_UN_SITIO As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_EMPUJABLE As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_ESCENARIO As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_LLEVABLE_PUESTO As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_ENTRABLE As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_COMESTIBLE As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_LLAVE As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_EN_TODAS_PARTES As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_CERRADO As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_APERTURABLE As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_ID_OBJETO As System.Windows.Forms.Label
+    Friend WithEvents txt_ID_OBJETO As System.Windows.Forms.TextBox
+    Friend WithEvents cbo_LOCALIZACION_OBJETO As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_LOCALIZACION_OBJETO As System.Windows.Forms.Label
+    Friend WithEvents pic_LLEVADO_AL_INICIO As System.Windows.Forms.PictureBox
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents rtxt_DESCRIPCIÓN_DEL_JUGADOR As System.Windows.Forms.RichTextBox
+    Friend WithEvents ToolStripPSIs As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonNUEVO_PSI As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cbo_LOCALIZACION_PSI As System.Windows.Forms.ComboBox
+    Friend WithEvents ContextMenuStripPSI As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NuevoPSIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_ID_PSI As System.Windows.Forms.TextBox
+    Friend WithEvents DarFormatoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,57 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents FicheroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NuevoFicheroJhiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AbriFicheroJhiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TerminarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AyudaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerAyudaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RegistrarProductoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AcercaDeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabINICIO As System.Windows.Forms.TabPage
+    Friend WithEvents TabLOCALIDADES As System.Windows.Forms.TabPage
+    Friend WithEvents TabOBJETOS As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox_AJUSTES_INICIALES As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_DESCRIPCION_DE_LA_HISTORIA As System.Windows.Forms.Label
+    Friend WithEvents lbl_AÑO_DE_CREACION As System.Windows.Forms.Label
+    Friend WithEvents lbl_VERSION As System.Windows.Forms.Label
+    Friend WithEvents lbl_GENERO As System.Windows.Forms.Label
+    Friend WithEvents lbl_TRAMA_DE_LA_HISTORIA As System.Windows.Forms.Label
+    Friend WithEvents lbl_LIBRERIAS As System.Windows.Forms.Label
+    Friend WithEvents lbl_AUTOR_DE_LA_AVENTURA As System.Windows.Forms.Label
+    Friend WithEvents lbl_TITULO_DE_LA_AVENTURA As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_Descripción_De_La_Historia As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Año_Creación As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Version As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Autor_De_La_Aventura As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Título_De_La_Aventura As System.Windows.Forms.TextBox
+    Friend WithEvents btn_LIBRERIAS As System.Windows.Forms.Button
+    Friend WithEvents rbtn_DESCRIPCION_LOCALIDAD_ABREVIADA As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn_DESCRIPCION_LOCALIDAD_COMPLETA As System.Windows.Forms.RadioButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txt_LOCALIDAD_DESCRIPCION_UNA_VEZ_VISITADA As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txt_LOCALIDAD_DESCRIPCION_INICIAL As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_DESCRIPCION_INICIAL As System.Windows.Forms.Label
+    Friend WithEvents txt_LOCALIDAD_NOMBRE As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_NOMBRE_DE_LA_LOCALIDAD As System.Windows.Forms.Label
+    Friend WithEvents lbl_LOCALIDADES As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txt_LOCALIDAD_ACTUAL As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+End Class
