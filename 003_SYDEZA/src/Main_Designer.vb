@@ -807,7 +807,7 @@ Partial Class Main
         Me.AyudaToolStripMenuItem.Name = "AyudaToolStripMenuItem"
         Me.AyudaToolStripMenuItem.Size = New System.Drawing.Size(50, 20)
         Me.AyudaToolStripMenuItem.Text = "&Ayuda"
-        Me.AyudaToolStripMenuItem.Visible = False
+        Me.AyudaToolStripMenuItem.Visible = True
         '
         'VerAyudaToolStripMenuItem
         '

@@ -1,0 +1,87 @@
+Imports System.Reflection
+
+''' <summary>
+''' Answers the program's modal dialogs as a user would: each InputBox or file dialog takes the
+''' next answer queued by the test (Nothing cancels it), each message box is read and accepted.
+''' A queued Action(Of Form) handles the next other modal form of the program.
+''' </summary>
+Public Module Dialogos
+    Public ReadOnly Respuestas As New Queue(Of Object)
+    Public ReadOnly Mensajes As New List(Of String)
+    Private reloj As Timer
+
+    Public Sub Responder(ParamArray respuestas() As Object)
+        For Each r In respuestas
+            Dialogos.Respuestas.Enqueue(r)
+        Next
+        If reloj Is Nothing Then
+            reloj = New Timer With {.Interval = 50}
+            AddHandler reloj.Tick, AddressOf Atender
+            reloj.Start()
+        End If
+    End Sub
+
+    ''' <summary>The main window, created as the program creates it, shown, with a new game file open.</summary>
+    Public Function Ventana() As SYDEZA.Main
+        Dim m = SYDEZA.My.MyProject.Forms.Main
+        If Not m.Visible Then m.Show()
+        Return m
+    End Function
+
+    ''' <summary>Fichero > Nuevo fichero Jhi with a title, an author and a new path; returns the path.</summary>
+    Public Function NuevoJuego(Optional titulo As String = "Cueva", Optional autor As String = "Ana") As String
+        Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "sydeza-" & Guid.NewGuid().ToString("N") & ".Jhi")
+        Responder(titulo, autor, ruta)
+        Ventana().NuevoFicheroJhiToolStripMenuItem.PerformClick()
+        Return ruta
+    End Function
+
+    ''' <summary>Fichero > Abrir fichero Jhi on the given path.</summary>
+    Public Sub Abrir(ruta As String)
+        Responder(ruta)
+        Ventana().AbriFicheroJhiToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>Raises a control's event (LostFocus, Click, ...) as the user's action would.</summary>
+    Public Sub Disparar(control As Object, evento As String)
+        control.GetType().GetMethod("On" & evento, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    Public Function Controles(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Controles(x)))
+    End Function
+
+    Public Function Boton(f As Form, ParamArray textos() As String) As Button
+        Return Controles(f).OfType(Of Button).FirstOrDefault(Function(b) textos.Contains(b.Text.Replace("&", "")))
+    End Function
+
+    Private Sub Atender(sender As Object, e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+            Dim tipo = f.GetType().FullName
+            If tipo.EndsWith("MessageBoxForm") Then
+                Mensajes.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                Controles(f).OfType(Of Button).First().PerformClick()
+            ElseIf Respuestas.Count = 0 Then
+                Continue For
+            ElseIf TypeOf Respuestas.Peek() Is Action(Of Form) Then
+                CType(Respuestas.Dequeue(), Action(Of Form))(f)
+            ElseIf tipo.EndsWith("DialogForm") Then
+                Dim ruta = CStr(Respuestas.Dequeue())
+                If ruta Is Nothing Then
+                    Boton(f, "Cancel").PerformClick()
+                Else
+                    Controles(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ruta
+                    Boton(f, "Save", "Open").PerformClick()
+                End If
+            ElseIf tipo = "System.Windows.Forms.Form" Then
+                Dim texto = CStr(Respuestas.Dequeue())
+                If texto Is Nothing Then
+                    Boton(f, "Cancel").PerformClick()
+                Else
+                    Controles(f).OfType(Of TextBox).First().Text = texto
+                    Boton(f, "OK").PerformClick()
+                End If
+            End If
+        Next
+    End Sub
+End Module
