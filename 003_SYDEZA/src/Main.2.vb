@@ -136,7 +136,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub ComandosDeTesteoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ComandosDeTesteoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ComandosDeTesteoToolStripMenuItem.Click
         AyudaTesteo.ShowDialog()
     End Sub
 

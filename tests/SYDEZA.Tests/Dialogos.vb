@@ -32,15 +32,24 @@ Public Module Dialogos
     Public Function NuevoJuego(Optional titulo As String = "Cueva", Optional autor As String = "Ana") As String
         Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "sydeza-" & Guid.NewGuid().ToString("N") & ".Jhi")
         Responder(titulo, autor, ruta)
-        Ventana().NuevoFicheroJhiToolStripMenuItem.PerformClick()
+        Disparar(Ventana().NuevoFicheroJhiToolStripMenuItem, "Click")
         Return ruta
     End Function
 
     ''' <summary>Fichero > Abrir fichero Jhi on the given path.</summary>
     Public Sub Abrir(ruta As String)
         Responder(ruta)
-        Ventana().AbriFicheroJhiToolStripMenuItem.PerformClick()
+        Disparar(Ventana().AbriFicheroJhiToolStripMenuItem, "Click")
     End Sub
+
+    ''' <summary>Runs SQL on a game file, to set up or read what a test needs.</summary>
+    Public Function Consultar(ruta As String, sql As String) As Object
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & ruta), cmd = cn.CreateCommand()
+            cn.Open()
+            cmd.CommandText = sql
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
 
     ''' <summary>Raises a control's event (LostFocus, Click, ...) as the user's action would.</summary>
     Public Sub Disparar(control As Object, evento As String)
