@@ -276,7 +276,7 @@ Public Class DarFormato
 
     End Sub
 
-    Private Sub SeleccionarCopiarYCerrarTextoFormatoINFORMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeleccionarCopiarYCerrarTextoFormatoINFORMToolStripMenuItem.Click
+    Private Sub SeleccionarCopiarYCerrarTextoFormatoINFORMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeleccionarCopiarYCerrarTextoFormatoINFORMToolStripMenuItem.Click, ToolStripButtonSeleccionarCopiarYCerrarFormatoInform.Click
         If rtxt_CON_FORMATO_INFORM.Text <> "" Then
             ' Copies everything except the final character. If the text is exactly one character
             ' long, the string passed is empty, SetText throws, and Close is not reached.

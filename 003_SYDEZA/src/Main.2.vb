@@ -126,12 +126,12 @@ Partial Public Class Main
         cnPracticas.Close()
     End Sub
 
-    Private Sub ToolStripButtonNUEVALOCALIDAD_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButtonNUEVALOCALIDAD_Click_1(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonNUEVALOCALIDAD.Click
 
         Call CrearNuevaLocalidad()
     End Sub
 
-    Private Sub CrearNuevaLocalidadToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CrearNuevaLocalidadToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CrearNuevaLocalidadToolStripMenuItem.Click
         Call CrearNuevaLocalidad()
 
     End Sub
@@ -140,12 +140,12 @@ Partial Public Class Main
         AyudaTesteo.ShowDialog()
     End Sub
 
-    Private Sub lst_LOCALIDADES_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub lst_LOCALIDADES_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lst_LOCALIDADES.SelectedIndexChanged
         Call CargarLaBaseDeDatosDesdeListboxLocalidades()
 
     End Sub
 
-    Private Sub chk_PUERTA_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub chk_PUERTA_Click(sender As System.Object, e As System.EventArgs) Handles chk_PUERTA.Click
 
         Dim strBase As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
         Dim cnPracticas As New OleDb.OleDbConnection(strBase)
@@ -176,7 +176,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub chk_OSCURA_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub chk_OSCURA_Click(sender As System.Object, e As System.EventArgs) Handles chk_OSCURA.Click
 
         Dim strBase As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
         Dim cnPracticas As New OleDb.OleDbConnection(strBase)
@@ -196,7 +196,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub chk_PUERTA_NO_APERTURABLE_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub chk_PUERTA_NO_APERTURABLE_Click(sender As System.Object, e As System.EventArgs) Handles chk_PUERTA_NO_APERTURABLE.Click
 
 
         Dim strBase As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
@@ -214,9 +214,16 @@ Partial Public Class Main
 
         cnPracticas.Close()
 
+        ' Ticking it unticked these three on screen (CheckedChanged); they are saved so too.
+        If boolValor Then
+            chk_PUERTA_ABIERTA_Click(sender, e)
+            chk_PUERTA_CON_CERROJO_Click(sender, e)
+            chk_PUERTA_PUESTO_EL_CERROJO_Click(sender, e)
+        End If
+
     End Sub
 
-    Private Sub chk_PUERTA_ABIERTA_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub chk_PUERTA_ABIERTA_Click(sender As System.Object, e As System.EventArgs) Handles chk_PUERTA_ABIERTA.Click
 
 
         Dim strBase As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
@@ -234,9 +241,12 @@ Partial Public Class Main
 
         cnPracticas.Close()
 
+        ' Ticking it unticked PUESTO_EL_CERROJO on screen; it is saved so too.
+        If boolValor Then chk_PUERTA_PUESTO_EL_CERROJO_Click(sender, e)
+
     End Sub
 
-    Private Sub chk_PUERTA_PUESTO_EL_CERROJO_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub chk_PUERTA_PUESTO_EL_CERROJO_Click(sender As System.Object, e As System.EventArgs) Handles chk_PUERTA_PUESTO_EL_CERROJO.Click
 
         Dim strBase As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
         Dim cnPracticas As New OleDb.OleDbConnection(strBase)
@@ -252,6 +262,9 @@ Partial Public Class Main
         mySQL.Dispose()
 
         cnPracticas.Close()
+
+        ' Ticking it unticked ABIERTA on screen; it is saved so too.
+        If boolValor Then chk_PUERTA_ABIERTA_Click(sender, e)
 
     End Sub
 

@@ -869,7 +869,7 @@ Partial Public Class Main
     ''' Checking chk_OSCURA hides chk_PUERTA, and unchecking it shows chk_PUERTA again. Only Visible
     ''' changes, so a hidden chk_PUERTA keeps its checked state.
     ''' </summary>
-    Private Sub chk_OSCURA_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chk_OSCURA_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chk_OSCURA.CheckedChanged
         ' The two Ifs together cover both states, so Visible always ends as the opposite of
         ' chk_OSCURA.Checked.
         If chk_OSCURA.Checked = True Then

@@ -5,7 +5,7 @@ Partial Public Class Main
     ''' When NO_APERTURABLE is ticked, ABIERTA, CON_CERROJO and PUESTO_EL_CERROJO are hidden and
     ''' unticked. Unticking it shows them again but leaves them unticked.
     ''' </summary>
-    Private Sub chk_PUERTA_NO_APERTURABLE_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_PUERTA_NO_APERTURABLE_CheckedChanged(sender As Object, e As EventArgs) Handles chk_PUERTA_NO_APERTURABLE.CheckedChanged
         If chk_PUERTA_NO_APERTURABLE.Checked Then
             chk_PUERTA_ABIERTA.Visible = False
             chk_PUERTA_ABIERTA.Checked = False
@@ -24,7 +24,7 @@ Partial Public Class Main
     ''' ABIERTA and PUESTO_EL_CERROJO exclude each other: ticking ABIERTA hides and unticks
     ''' PUESTO_EL_CERROJO, and unticking shows it again.
     ''' </summary>
-    Private Sub chk_PUERTA_ABIERTA_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_PUERTA_ABIERTA_CheckedChanged(sender As Object, e As EventArgs) Handles chk_PUERTA_ABIERTA.CheckedChanged
         If chk_PUERTA_ABIERTA.Checked Then
             chk_PUERTA_PUESTO_EL_CERROJO.Visible = False
             chk_PUERTA_PUESTO_EL_CERROJO.Checked = False
@@ -37,7 +37,7 @@ Partial Public Class Main
     ''' This mirrors the ABIERTA handler, so whichever of the two is ticked last wins and the other
     ''' is hidden.
     ''' </summary>
-    Private Sub chk_PUERTA_PUESTO_EL_CERROJO_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk_PUERTA_PUESTO_EL_CERROJO_CheckedChanged(sender As Object, e As EventArgs) Handles chk_PUERTA_PUESTO_EL_CERROJO.CheckedChanged
         If chk_PUERTA_PUESTO_EL_CERROJO.Checked Then
             chk_PUERTA_ABIERTA.Visible = False
             chk_PUERTA_ABIERTA.Checked = False
@@ -228,7 +228,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub cbo_Genero_LostFocus(sender As Object, e As EventArgs)
+    Private Sub cbo_Genero_LostFocus(sender As Object, e As EventArgs) Handles cbo_Genero.LostFocus
         cbo_Genero.Text = Replace(cbo_Genero.Text, """", "")
         cbo_Genero.Text = Replace(cbo_Genero.Text, "'", "")
         Dim txtConnection As String
@@ -256,7 +256,7 @@ Partial Public Class Main
         StarConn.Close()
     End Sub
 
-    Private Sub chk_PUERTA_CON_CERROJO_Click(sender As Object, e As EventArgs)
+    Private Sub chk_PUERTA_CON_CERROJO_Click(sender As Object, e As EventArgs) Handles chk_PUERTA_CON_CERROJO.Click
         Dim txtConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
         Dim StarConn As New OleDb.OleDbConnection(txtConnection)
         StarConn.Open()
@@ -272,7 +272,7 @@ Partial Public Class Main
         StarConn.Close()
     End Sub
 
-    Private Sub lstbox_OBJETOS_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lstbox_OBJETOS_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstbox_OBJETOS.SelectedIndexChanged
         Call CargarLaBaseDeDatosDesdeListboxObjetos()
     End Sub
 

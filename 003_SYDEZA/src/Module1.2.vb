@@ -9,7 +9,7 @@ Module Module1
     ''' messages from InsteadLocalidades, and shows it in the ListarProp dialog. An empty name shows
     ''' an error and nothing else happens.
     ''' </summary>
-    Public Sub ListarPropiedadesLocalidad()
+    Public Sub ListarPropiedadesLocalidad(Optional ByVal MostrarListado As Boolean = True)
 
         ' Only an exactly empty name is rejected; a name of spaces passes and is used as typed.
         If Main.txt_LOCALIDAD_NOMBRE.Text <> "" Then
@@ -98,9 +98,12 @@ Module Module1
 
         Propiedades_de_la_localidad = Propiedades_de_la_localidad & "  [ ==== Fin Localidad: " & UCase(Main.txt_LOCALIDAD_NOMBRE.Text) & " ====]" & vbLf & vbLf
 
-        ListarProp.Rtxt_Propiedades_Objetos.Text = Propiedades_de_la_localidad
-        ' ShowDialog is modal, so this call returns only after the dialog is closed.
-        ListarProp.ShowDialog()
+        ' ListarTodasLasLocalidades passes False: it gathers every room's text and shows it once.
+        If MostrarListado Then
+            ListarProp.Rtxt_Propiedades_Objetos.Text = Propiedades_de_la_localidad
+            ' ShowDialog is modal, so this call returns only after the dialog is closed.
+            ListarProp.ShowDialog()
+        End If
 
     End Sub
 

@@ -5,7 +5,7 @@ Partial Module Module1
     ''' ListarProp. The result is kept in the module-level Propiedades_del_Objeto, one statement per
     ''' line, each ending in Chr(10).
     ''' </summary>
-    Public Sub ListarPropiedadesObjetos()
+    Public Sub ListarPropiedadesObjetos(Optional ByVal MostrarListado As Boolean = True)
 
         If Not Main.txt_Nombre_Objeto.Text = "" Then
             ' Starting with the header assignment, not appending, discards whatever an earlier
@@ -412,10 +412,13 @@ Partial Module Module1
         'final del objeto!!!
         Propiedades_del_Objeto = Propiedades_del_Objeto & "  [ ==== Fin Descripcion de " & UCase(Main.txt_Nombre_Objeto.Text) & " ====]" & Chr(10) & Chr(10)
 
-        ' The whole accumulated text replaces the preview box contents before the dialog opens.
-        ListarProp.Rtxt_Propiedades_Objetos.Text = Propiedades_del_Objeto
-        ' ShowDialog is modal, so this call returns only after the writer closes the preview.
-        ListarProp.ShowDialog()
+        ' ListarTodosLosObjetos passes False: it gathers every object's text and shows it once.
+        If MostrarListado Then
+            ' The whole accumulated text replaces the preview box contents before the dialog opens.
+            ListarProp.Rtxt_Propiedades_Objetos.Text = Propiedades_del_Objeto
+            ' ShowDialog is modal, so this call returns only after the writer closes the preview.
+            ListarProp.ShowDialog()
+        End If
     End Sub
 
 End Module

@@ -1035,6 +1035,9 @@ Module Module2
         Main.cbo_Status_Line_Right_2.Text = readerObjetos("StatusLineRight2").ToString
         Main.cbo_Status_Line_Right_3.Text = readerObjetos("StatusLineRight3").ToString
 
+        ' The game's extensions, one per line, go to the Librerias form, which the opening lists.
+        Librerias.CargarLibrerias(readerObjetos("Librerias").ToString)
+
         '*****************************************************************************************************************
 
         Dim commandLocalidades As New OleDbCommand("SELECT * FROM LOCALIDADES", cn)
@@ -1044,8 +1047,8 @@ Module Module2
         Main.lst_LOCALIDADES.Items.Clear()
 
         ' There is no ORDER BY, so the list shows rows in whatever order Jet returns them. The
-        ' record loaders display list position plus one as the Id, and that equals the real Id
-        ' only while the order is 1, 2, 3... with no gaps.
+        ' room loader takes the Id from the row; the object and PSI loaders display list position
+        ' plus one, which equals the real Id only while the order is 1, 2, 3... with no gaps.
         While readerLocalidades.Read
             Main.lst_LOCALIDADES.Items.Add(readerLocalidades("NombreLocalidad").ToString)
         End While
@@ -1147,9 +1150,7 @@ Module Module2
         Dim D_ENTRAR As Integer
         Dim D_SALIR As Integer
 
-        ' This is list position plus one, not the Id read from the row. It equals the Id only
-        ' while the list is in Id order without gaps.
-        Main.txt_ID.Text = Main.lst_LOCALIDADES.SelectedIndex + 1
+        Main.CargandoLocalidad = True
 
         Dim nombredelalocalidad = Main.lst_LOCALIDADES.SelectedItem.ToString
         Main.txt_LOCALIDAD_NOMBRE.Text = nombredelalocalidad
@@ -1167,6 +1168,10 @@ Module Module2
         ' The name came from this same table, so a row is expected. If that row was deleted
         ' meanwhile, the field reads below fail.
         readerLocalidades.Read()
+
+        ' The Id of the row found by name, not the list position, so the saves that go through
+        ' txt_ID reach this room in whatever order the list is shown.
+        Main.txt_ID.Text = readerLocalidades("Id").ToString
 
         Main.txt_LOCALIDAD_NOMBRE.Text = readerLocalidades("NombreLocalidad").ToString
         Main.txt_LOCALIDADES_NOMBRE_IMPRESO.Text = readerLocalidades("NombreImpreso").ToString
@@ -1516,6 +1521,7 @@ Module Module2
         '*****************************************************************************************************
         cn.Close()
         '****************************************************************************************************
+        Main.CargandoLocalidad = False
 
     End Sub
 

@@ -40,6 +40,21 @@ Public Class MenuTests
     End Sub
 
     <Test>
+    Public Sub LoQueGuardaUnManejadorSeLeeAlReabrir()
+        Dim m = Dialogos.Ventana()
+        Dim ruta = Dialogos.NuevoJuego()
+        m.chk_Banner_text.Checked = True
+        m.cbo_Status_Line_Left_1.Text = "Puntos"
+        Dialogos.Disparar(m.cbo_Status_Line_Left_1, "LostFocus")
+        m.chk_Banner_text.Checked = False
+        Dialogos.Consultar(ruta, "UPDATE INICIO SET Chk_BannerText = 1")
+        m.cbo_Status_Line_Left_1.Text = ""
+        Dialogos.Abrir(ruta)
+        Assert.That(m.chk_Banner_text.Checked)
+        Assert.That(m.cbo_Status_Line_Left_1.Text, [Is].EqualTo("Puntos"))
+    End Sub
+
+    <Test>
     Public Sub AyudaMuestraSusMensajesYVentanas()
         Dim m = Dialogos.Ventana()
         Dialogos.Mensajes.Clear()
