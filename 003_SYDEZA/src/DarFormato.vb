@@ -12,7 +12,8 @@ Public Class DarFormato
     ''' keystroke runs the full save, load and replace sequence below.
     ''' </summary>
     Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtxt_CON_FORMATO.TextChanged
-        rtxt_CON_FORMATO.Font = New Font("Microsoft Sans Serif", 12, FontStyle.Regular)
+        ' Mono's RichTextBox drops all bold and italic when given a font, even an equal one.
+        If Not rtxt_CON_FORMATO.Font.Equals(New Font("Microsoft Sans Serif", 12, FontStyle.Regular)) Then rtxt_CON_FORMATO.Font = New Font("Microsoft Sans Serif", 12, FontStyle.Regular)
         ' The RTF is sent through a file named "formato.rtf" in the current directory, which is
         ' overwritten on every change. Loading it back as plain text puts the raw RTF markup into
         ' the hidden box, so the steps below can edit control words as ordinary text.

@@ -127,9 +127,14 @@ Partial Public Class Main
 
     Private Sub CargarFicheroToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CargarFicheroToolStripMenuItem.Click
         Dim dlgAbrir As New OpenFileDialog
+        ' A missing file is reported here, as CargarLaBaseDeDatos does, not by the dialog.
+        dlgAbrir.CheckFileExists = False
 
-        ' The dialog itself reports a file that does not exist.
         If dlgAbrir.ShowDialog() = DialogResult.OK Then
+            If Not File.Exists(dlgAbrir.FileName) Then
+                MsgBox("Se ha producido un error al abrir el fichero")
+                Exit Sub
+            End If
             rtxt_TEXTO_FUENTE_ORIGINAL.Text = File.ReadAllText(dlgAbrir.FileName)
         End If
     End Sub

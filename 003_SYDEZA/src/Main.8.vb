@@ -6,7 +6,7 @@ Partial Public Class Main
     '----------------------------------------------------- NUEVAS LOCALIDADES, OBJETOS Y PSIS
 
     ''' <summary>
-    ''' Asks for the new room's name, adds its LOCALIDADES row with every Yes/No column False, and
+    ''' Asks for the new room's name, adds its LOCALIDADES row, and
     ''' selects it in lst_LOCALIDADES. The first room brings the room controls back.
     ''' </summary>
     Private Sub CrearNuevaLocalidad()
@@ -32,14 +32,9 @@ Partial Public Class Main
         Dim cnPracticas As New OleDb.OleDbConnection(strBase)
         cnPracticas.Open()
 
-        Dim mySQL As New OleDb.OleDbCommand("INSERT INTO LOCALIDADES (NombreLocalidad, Oscura, Puerta, No_Aperturable, Con_Cerrojo, Abierta, Puesto_El_Cerrojo) VALUES (?, ?, ?, ?, ?, ?, ?)", cnPracticas)
+        ' Yes/No columns start False.
+        Dim mySQL As New OleDb.OleDbCommand("INSERT INTO LOCALIDADES (NombreLocalidad) VALUES (?)", cnPracticas)
         mySQL.Parameters.AddWithValue("@NombreLocalidad", NombreNuevaLocalidad)
-        mySQL.Parameters.AddWithValue("@Oscura", False)
-        mySQL.Parameters.AddWithValue("@Puerta", False)
-        mySQL.Parameters.AddWithValue("@No_Aperturable", False)
-        mySQL.Parameters.AddWithValue("@Con_Cerrojo", False)
-        mySQL.Parameters.AddWithValue("@Abierta", False)
-        mySQL.Parameters.AddWithValue("@Puesto_El_Cerrojo", False)
         Dim myReader As OleDb.OleDbDataReader = mySQL.ExecuteReader(CommandBehavior.CloseConnection)
         mySQL.Dispose()
 
@@ -76,30 +71,8 @@ Partial Public Class Main
         Dim StarConn As New OleDb.OleDbConnection(txtConnection)
         StarConn.Open()
 
-        Dim command As New OleDb.OleDbCommand("INSERT INTO OBJETOS (Nombre, Femenino, LlevadoAlInicio, Llave, Contenedor, Aperturable, Cerrado, CerradoConLlave, CapacidadDeCarga, Transparente, Luminoso, InterruptorON, InterruptorOFF, Ubicuo, EnTodasPartes, Comestible, Entrable, LlevablePuesto, Escenario, Empujable, FijoEnUnSitio, Portable, Cogido) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", StarConn)
+        Dim command As New OleDb.OleDbCommand("INSERT INTO OBJETOS (Nombre) VALUES (?)", StarConn)
         command.Parameters.AddWithValue("@Nombre", NombreNuevoObjeto)
-        command.Parameters.AddWithValue("@Femenino", False)
-        command.Parameters.AddWithValue("@LlevadoAlInicio", False)
-        command.Parameters.AddWithValue("@Llave", False)
-        command.Parameters.AddWithValue("@Contenedor", False)
-        command.Parameters.AddWithValue("@Aperturable", False)
-        command.Parameters.AddWithValue("@Cerrado", False)
-        command.Parameters.AddWithValue("@CerradoConLlave", False)
-        command.Parameters.AddWithValue("@CapacidadDeCarga", False)
-        command.Parameters.AddWithValue("@Transparente", False)
-        command.Parameters.AddWithValue("@Luminoso", False)
-        command.Parameters.AddWithValue("@InterruptorON", False)
-        command.Parameters.AddWithValue("@InterruptorOFF", False)
-        command.Parameters.AddWithValue("@Ubicuo", False)
-        command.Parameters.AddWithValue("@EnTodasPartes", False)
-        command.Parameters.AddWithValue("@Comestible", False)
-        command.Parameters.AddWithValue("@Entrable", False)
-        command.Parameters.AddWithValue("@LlevablePuesto", False)
-        command.Parameters.AddWithValue("@Escenario", False)
-        command.Parameters.AddWithValue("@Empujable", False)
-        command.Parameters.AddWithValue("@FijoEnUnSitio", False)
-        command.Parameters.AddWithValue("@Portable", False)
-        command.Parameters.AddWithValue("@Cogido", False)
         Dim dr As OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
         command.Dispose()
 

@@ -43,7 +43,7 @@ Partial Module Module1
         If Main.rbtn_DESCRIPCION_LOCALIDAD_COMPLETA.Checked Then Propiedades_Iniciales = Propiedades_Iniciales & "Use full-length room descriptions." & vbLf
         ' The check box works in reverse: leaving it unchecked is what turns scoring off.
         If (Not Main.chk_MARCADOR_DE_PUNTOS.Checked) Then Propiedades_Iniciales = Propiedades_Iniciales & "Use no scoring." & vbLf
-        If (Not Main.chk_PREVENCION_DE_DESHACER.Checked) Then Propiedades_Iniciales = Propiedades_Iniciales & "Use undo prevention." & vbLf
+        If Main.chk_PREVENCION_DE_DESHACER.Checked Then Propiedades_Iniciales = Propiedades_Iniciales & "Use undo prevention." & vbLf
         Propiedades_Iniciales = Propiedades_Iniciales & "    [ === Fin Opciones === ]" & vbLf & vbLf & vbLf
 
         ' SECCIÓN REFERENCIA BIBLIOGRAFICA

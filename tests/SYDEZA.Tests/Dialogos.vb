@@ -28,11 +28,15 @@ Public Module Dialogos
         Return m
     End Function
 
-    ''' <summary>Fichero > Nuevo fichero Jhi with a title, an author and a new path; returns the path.</summary>
+    ''' <summary>
+    ''' Fichero > Nuevo fichero Jhi with a title, an author and a new path, then Abrir on it, which
+    ''' empties the lists of an earlier test's game; returns the path.
+    ''' </summary>
     Public Function NuevoJuego(Optional titulo As String = "Cueva", Optional autor As String = "Ana") As String
         Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "sydeza-" & Guid.NewGuid().ToString("N") & ".Jhi")
         Responder(titulo, autor, ruta)
         Disparar(Ventana().NuevoFicheroJhiToolStripMenuItem, "Click")
+        Abrir(ruta)
         Return ruta
     End Function
 

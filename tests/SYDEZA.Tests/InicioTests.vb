@@ -7,6 +7,10 @@ Public Class InicioTests
     Public Sub LosAjustesDeInicioSeGuardanAlDejarElCampoYSeLeenAlAbrir()
         Dim m = Dialogos.Ventana()
         Dim ruta = Dialogos.NuevoJuego()
+        m.rbtn_DESCRIPCION_LOCALIDAD_ABREVIADA.Checked = False
+        m.rbtn_DESCRIPCION_LOCALIDAD_COMPLETA.Checked = False
+        m.chk_MARCADOR_DE_PUNTOS.Checked = False
+        m.chk_PREVENCION_DE_DESHACER.Checked = False
         Dim textos = New Dictionary(Of Control, String) From {
             {m.txt_Título_De_La_Aventura, "La ""Cueva"""}, {m.txt_Autor_De_La_Aventura, "Ana"}, {m.txt_Trama_de_la_historia, "Una huida"},
             {m.txt_Version, "2"}, {m.txt_Año_Creación, "2011"}, {m.txt_Descripción_De_La_Historia, "Cuento"},
@@ -55,7 +59,7 @@ Public Class InicioTests
         Assert.That(m.lbl_RUTA_DEL_GRAFICO_INICIO.Text, [Is].EqualTo(IO.Path.GetFileName(grafico)))
         Assert.That(m.PictureBox_GRAFICO_INICIO.ImageLocation, [Is].EqualTo(grafico))
 
-        m.bto_ELIMINAR_GRAFICO_INICIO.PerformClick()
+        Dialogos.Disparar(m.bto_ELIMINAR_GRAFICO_INICIO, "Click")
         Assert.That(m.PictureBox_GRAFICO_INICIO.Image, [Is].Null)
         Assert.That(m.lbl_RUTA_DEL_GRAFICO_INICIO.Text, [Is].Empty)
         Assert.That(Dialogos.Consultar(ruta, "SELECT Gráfico || '|' || RutaDelGráfico FROM INICIO"), [Is].EqualTo("|"))
@@ -67,28 +71,28 @@ Public Class InicioTests
         Dialogos.NuevoJuego("Faro", "Luis")
         m.rbtn_DESCRIPCION_LOCALIDAD_COMPLETA.Checked = True
         m.chk_MARCADOR_DE_PUNTOS.Checked = False
-        Dim librerias As Form = Nothing
+        m.chk_PREVENCION_DE_DESHACER.Checked = True
         Dialogos.Responder(CType(Sub(f As Form)
-                                     librerias = f
-                                     f.Close()
+                                     f.BeginInvoke(Sub()
+                                                       Dialogos.Responder("Include Basic Screen Effects by Emily Short")
+                                                       CType(f, Librerias).btn_LIBRERIAS_Añadir.PerformClick()
+                                                       f.Close()
+                                                   End Sub)
                                  End Sub, Action(Of Form)))
-        m.btn_LIBRERIAS.PerformClick()
-        Assert.That(librerias, [Is].InstanceOf(Of Librerias))
+        Dialogos.Disparar(m.btn_LIBRERIAS, "Click")
         Dim texto = ""
         Dialogos.Responder(CType(Sub(f As Form)
                                      texto = CType(f, ListarProp).Rtxt_Propiedades_Objetos.Text
                                      f.Close()
                                  End Sub, Action(Of Form)))
-        m.btn_Ver_Texto_Opciones_Inicio.PerformClick()
+        Dialogos.Disparar(m.btn_Ver_Texto_Opciones_Inicio, "Click")
         Assert.That(texto, [Does].StartWith("""Faro"" by Luis."))
-        Assert.That(texto, [Does].Contain("Use full-length room descriptions." & vbLf & "Use no scoring."))
-        For Each libreria In CType(librerias, Librerias).CheckedListBox_LIBRERIAS.Items
-            Assert.That(texto, [Does].Contain(libreria.ToString() & "."))
-        Next
+        Assert.That(texto, [Does].Contain("Use full-length room descriptions." & vbLf & "Use no scoring." & vbLf & "Use undo prevention." & vbLf & "    [ === Fin Opciones"))
+        Assert.That(texto, [Does].Contain("Include Basic Screen Effects by Emily Short." & vbLf))
 
         Dialogos.Mensajes.Clear()
         m.txt_Autor_De_La_Aventura.Text = ""
-        m.btn_Ver_Texto_Opciones_Inicio.PerformClick()
+        Dialogos.Disparar(m.btn_Ver_Texto_Opciones_Inicio, "Click")
         Assert.That(Dialogos.Mensajes, [Has].Some.StartsWith("No se ha especificado nombre o autor"))
     End Sub
 End Class

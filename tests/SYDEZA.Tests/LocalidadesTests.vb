@@ -129,7 +129,7 @@ Public Class LocalidadesTests
                                      Dialogos.Disparar(instead.txt_INSTEAD_LOCALIDAD_SUBIR, "LostFocus")
                                      f.Close()
                                  End Sub, Action(Of Form)))
-        m.btn_SU.PerformClick()
+        Dialogos.Disparar(m.btn_SU, "Click")
         Assert.That(Localidad(ruta, "InsteadSubir", "Playa"), [Is].EqualTo("No hay escalera"))
 
         SYDEZA.My.MyProject.Forms.InsteadLocalidades.txt_INSTEAD_LOCALIDAD_SUBIR.Text = ""
@@ -155,7 +155,7 @@ Public Class LocalidadesTests
         Assert.That(m.lbl_RUTA_DEL_GRAFICO_LOCALIDAD.Text, [Is].EqualTo(IO.Path.GetFileName(grafico)))
         Assert.That(m.PictureBox_GRAFICO_LOCALIDAD.ImageLocation, [Is].EqualTo(grafico))
 
-        m.btn_ELIMINAR_GRAFICO_LOCALIDAD.PerformClick()
+        Dialogos.Disparar(m.btn_ELIMINAR_GRAFICO_LOCALIDAD, "Click")
         Assert.That(m.PictureBox_GRAFICO_LOCALIDAD.Image, [Is].Null)
         Assert.That(m.lbl_RUTA_DEL_GRAFICO_LOCALIDAD.Text, [Is].Empty)
         Assert.That(Localidad(ruta, "Gráfico || RutaDelGráfico", "Playa"), [Is].Empty)
@@ -211,7 +211,7 @@ Public Class LocalidadesTests
                                      texto = CType(f, ListarProp).Rtxt_Propiedades_Objetos.Text
                                      f.Close()
                                  End Sub, Action(Of Form)))
-        m.btn_LOCALIDADES_GENERAR_CODIGO_INFORM.PerformClick()
+        Dialogos.Disparar(m.btn_LOCALIDADES_GENERAR_CODIGO_INFORM, "Click")
         Assert.That(texto, [Does].Contain("LOCALIDAD: PLAYA").And.Contain("Playa is a room.").And.Contain("[if unvisited]Hay arena.").And.Contain("Playa is south of Faro."))
     End Sub
 

@@ -11,24 +11,28 @@ Public Class VentanasTests
                                  End Sub, Action(Of Form)))
     End Sub
 
-    Private Sub ElegirFuente(familia As String)
+    ''' <summary>Chooses the given entry of the font dialog's list of families; returns its name.</summary>
+    Private Function ElegirFuente(boton As Button, indice As Integer) As String
+        Dim elegida = ""
         AlAbrirse(Sub(f)
-                      Dialogos.Controles(f).OfType(Of ListBox).First().SelectedItem = familia
+                      Dim familias = Dialogos.Controles(f).OfType(Of ListBox).Last()
+                      familias.SelectedIndex = indice
+                      elegida = familias.Text
                       Dialogos.Boton(f, "OK").PerformClick()
                   End Sub)
-    End Sub
+        Dialogos.Disparar(boton, "Click")
+        Return elegida
+    End Function
 
     <Test>
     Public Sub LaFuenteElegidaMuestraSuNombre()
         Dim m = Dialogos.Ventana()
         Dialogos.NuevoJuego()
-        Dim familias = Drawing.FontFamily.Families.Select(Function(f) f.Name).ToList()
-        ElegirFuente(familias(0))
-        m.btn_FUENTE_MAPA.PerformClick()
-        Assert.That(m.lbl_FUENTE_MAPA.Text, [Is].EqualTo(familias(0)))
-        ElegirFuente(familias(1))
-        m.btn_FUENTE_DEL_TÍTULO.PerformClick()
-        Assert.That(m.lbl_FUENTE_DEL_TÍTULO.Text, [Is].EqualTo(familias(1)))
+        Dim elegida = ElegirFuente(m.btn_FUENTE_MAPA, 1)
+        Assert.That(elegida, [Is].Not.Empty)
+        Assert.That(m.lbl_FUENTE_MAPA.Text, [Is].EqualTo(elegida))
+        elegida = ElegirFuente(m.btn_FUENTE_DEL_TÍTULO, 2)
+        Assert.That(m.lbl_FUENTE_DEL_TÍTULO.Text, [Is].EqualTo(elegida))
     End Sub
 
     <Test>
@@ -43,7 +47,7 @@ Public Class VentanasTests
         m.ComboBox20.Text = "Circulo"
         Dim texto = ""
         AlAbrirse(Sub(f) texto = CType(f, ListarProp).Rtxt_Propiedades_Objetos.Text)
-        m.btn_VER_TEXTO_MAPA.PerformClick()
+        Dialogos.Disparar(m.btn_VER_TEXTO_MAPA, "Click")
         Assert.That(texto, [Does].Contain("Index map with title set to ""Mundo""." & vbLf))
         Assert.That(texto, [Does].Contain("Index map with room-size set to 40." & vbLf & "Index map with room-colour set to ""Azul""."))
         Assert.That(texto, [Does].Contain("Index map with monochrome set to on."))
@@ -58,13 +62,13 @@ Public Class VentanasTests
         Dim fichero = IO.Path.GetTempFileName()
         IO.File.WriteAllText(fichero, "El faro brilla.")
         Dialogos.Responder(fichero)
-        m.CargarFicheroToolStripMenuItem.PerformClick()
+        Dialogos.Disparar(m.CargarFicheroToolStripMenuItem, "Click")
         Assert.That(m.rtxt_TEXTO_FUENTE_ORIGINAL.Text, [Is].EqualTo("El faro brilla."))
 
         Dialogos.Mensajes.Clear()
-        Dialogos.Responder(fichero & ".no", Nothing)
-        m.CargarFicheroToolStripMenuItem.PerformClick()
-        Assert.That(Dialogos.Mensajes, [Is].Not.Empty)
+        Dialogos.Responder(fichero & ".no")
+        Dialogos.Disparar(m.CargarFicheroToolStripMenuItem, "Click")
+        Assert.That(Dialogos.Mensajes, [Is].EqualTo({"Se ha producido un error al abrir el fichero"}))
         Assert.That(m.rtxt_TEXTO_FUENTE_ORIGINAL.Text, [Is].EqualTo("El faro brilla."))
     End Sub
 
@@ -80,16 +84,25 @@ Public Class VentanasTests
                       d.ToolStripButton1.PerformClick()
                       d.rtxt_CON_FORMATO.Select(4, 3)
                       d.ItálicaToolStripMenuItem.PerformClick()
-                      d.rtxt_CON_FORMATO.Select(8, 4)
-                      d.ToolStripButton3.PerformClick()
+                      d.rtxt_CON_FORMATO.Select(12, 0)
+                      d.rtxt_CON_FORMATO.SelectedText = "."
                       resultado = d.rtxt_CON_FORMATO_INFORM.Text
                       d.ToolStripButtonSeleccionarCopiarYCerrarFormatoInform.PerformClick()
                       copiado = Clipboard.GetText()
                       Assert.That(d.Visible, [Is].False)
                   End Sub)
         Module2.DarFormatoTexto()
-        Assert.That(resultado, [Does].StartWith("[Bold type]uno[Roman type] [Italic type]dos[Roman type] tres"))
-        Assert.That(resultado, [Does].StartWith(copiado))
+        Assert.That(resultado, [Is].EqualTo("[Bold type]uno[Roman type] [Italic type]dos[Roman type] tres."))
+        Assert.That(copiado, [Does].StartWith("[Bold type]uno[Roman type] [Italic type]dos[Roman type] tres"))
+    End Sub
+
+    <Test>
+    Public Sub UnaNuevaAccionSeEntiendeComoLaElegida()
+        Dim m = Dialogos.Ventana()
+        m.txt_VERBO_EN_INFINITIVO.Text = "agarrar"
+        m.cbo_NUEVA_ACCION.SelectedIndex = -1
+        m.cbo_NUEVA_ACCION.SelectedItem = "Coger"
+        Assert.That(m.rtxt_NUEVA_ACCION.Text, [Is].EqualTo("Understand the command ""agarrar"" as ""coger""."))
     End Sub
 
     <Test>
@@ -105,7 +118,7 @@ Public Class VentanasTests
                       s.Button1.PerformClick()
                       lista.AddRange(s.lsb_SCRIPT.Items.Cast(Of String))
                   End Sub)
-        m.btn_SCRIPT.PerformClick()
+        Dialogos.Disparar(m.btn_SCRIPT, "Click")
         Assert.That(lista, [Is].EqualTo({"Say ""Hola""", "End the game"}))
     End Sub
 
@@ -120,7 +133,7 @@ Public Class VentanasTests
                       Clipboard.Clear()
                       l.SeleccionarYCopiarTodoToolStripMenuItem.PerformClick()
                   End Sub)
-        m.btn_Ver_Texto_Opciones_Inicio.PerformClick()
+        Dialogos.Disparar(m.btn_Ver_Texto_Opciones_Inicio, "Click")
         Assert.That(texto, [Does].StartWith("""Isla"" by Eva."))
         Assert.That(Clipboard.GetText().Replace(vbCr, ""), [Is].EqualTo(texto))
     End Sub
