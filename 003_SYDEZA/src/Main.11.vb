@@ -111,11 +111,11 @@ Partial Public Class Main
     '----------------------------------------------------- ORDENAR Y BUSCAR LOCALIDADES
 
     Private Sub OrdenarLocalidadesAscendente_Click(sender As Object, e As System.EventArgs) Handles ToolStripButton5.Click, OrdenarAlfabéticamenteToolStripMenuItem.Click
-        OrdenarLocalidadesAlfabeticamente(False)
+        OrdenarListaAlfabeticamente(lst_LOCALIDADES, False)
     End Sub
 
     Private Sub OrdenarLocalidadesDescendente_Click(sender As Object, e As System.EventArgs) Handles ToolStripButton6.Click, BuscarLocalidadToolStripMenuItem.Click
-        OrdenarLocalidadesAlfabeticamente(True)
+        OrdenarListaAlfabeticamente(lst_LOCALIDADES, True)
     End Sub
 
     Private Sub OrdenarLocalidadesPorCreacion_Click(sender As Object, e As System.EventArgs) Handles ToolStripButton14.Click, OrdenarPorCreaciónToolStripMenuItem.Click
@@ -123,14 +123,14 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Sorts the names in the list and selects again the room that was selected. The loader reads
-    ''' the room's ID from its row, so the new order changes no saved row.
+    ''' Sorts the names in a list of rooms, objects or PSIs and selects again the entry that was
+    ''' selected. The loaders find the row by name, so the new order changes no saved row.
     ''' </summary>
-    Private Sub OrdenarLocalidadesAlfabeticamente(ByVal Descendente As Boolean)
-        Dim Seleccionada As Object = lst_LOCALIDADES.SelectedItem
+    Private Sub OrdenarListaAlfabeticamente(ByVal Lista As ListBox, ByVal Descendente As Boolean)
+        Dim Seleccionada As Object = Lista.SelectedItem
 
         Dim Nombres As New List(Of String)
-        For Each Nombre As String In lst_LOCALIDADES.Items
+        For Each Nombre As String In Lista.Items
             Nombres.Add(Nombre)
         Next
         Nombres.Sort(StringComparer.CurrentCultureIgnoreCase)
@@ -138,27 +138,34 @@ Partial Public Class Main
             Nombres.Reverse()
         End If
 
-        lst_LOCALIDADES.Items.Clear()
-        lst_LOCALIDADES.Items.AddRange(Nombres.ToArray)
+        Lista.Items.Clear()
+        Lista.Items.AddRange(Nombres.ToArray)
 
         If Seleccionada IsNot Nothing Then
-            lst_LOCALIDADES.SelectedItem = Seleccionada
+            Lista.SelectedItem = Seleccionada
         End If
     End Sub
 
     Private Sub BuscarLocalidad_Click(sender As Object, e As System.EventArgs) Handles ToolStripButton7.Click, BuscarLocalidadToolStripMenuItem1.Click
-        Dim NombreBuscado As String = InputBox("Nombre de la localidad:", "Buscar localidad")
+        BuscarEnLista(lst_LOCALIDADES, "Nombre de la localidad:", "Buscar localidad", "No existe ninguna localidad con el nombre ")
+    End Sub
+
+    ''' <summary>
+    ''' Asks for a name and selects it in the list; a name that is not there is reported.
+    ''' </summary>
+    Private Sub BuscarEnLista(ByVal Lista As ListBox, ByVal Pregunta As String, ByVal Titulo As String, ByVal NoExiste As String)
+        Dim NombreBuscado As String = InputBox(Pregunta, Titulo)
 
         ' InputBox returns an empty string on Cancel.
         If NombreBuscado = "" Then
             Exit Sub
         End If
 
-        Dim Posicion As Integer = lst_LOCALIDADES.FindStringExact(NombreBuscado)
+        Dim Posicion As Integer = Lista.FindStringExact(NombreBuscado)
         If Posicion = -1 Then
-            MsgBox("No existe ninguna localidad con el nombre """ & NombreBuscado & """.", , "BUSCAR LOCALIDAD")
+            MsgBox(NoExiste & """" & NombreBuscado & """.", , UCase(Titulo))
         Else
-            lst_LOCALIDADES.SelectedIndex = Posicion
+            Lista.SelectedIndex = Posicion
         End If
     End Sub
 

@@ -133,11 +133,11 @@ Partial Public Class Main
     ''' The object handlers find the row by name, so the list may be shown in any order.
     ''' </summary>
     Private Sub OrdenarObjetosAscendente_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click, OrdenarObjetosAlfabéticamenteAscendenteToolStripMenuItem.Click
-        RellenarListaPorCreacion(lstbox_OBJETOS, "SELECT * FROM OBJETOS ORDER BY Nombre", "Nombre")
+        OrdenarListaAlfabeticamente(lstbox_OBJETOS, False)
     End Sub
 
     Private Sub OrdenarObjetosDescendente_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click, OrdenarObjetosAlfabéticamenteDescendenteToolStripMenuItem.Click
-        RellenarListaPorCreacion(lstbox_OBJETOS, "SELECT * FROM OBJETOS ORDER BY Nombre DESC", "Nombre")
+        OrdenarListaAlfabeticamente(lstbox_OBJETOS, True)
     End Sub
 
     Private Sub OrdenarporCreaciónToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrdenarporCreaciónToolStripMenuItem1.Click
@@ -145,19 +145,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub BuscarObjeto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click, BuscarObjetoToolStripMenuItem.Click
-        Dim NombreBuscado As String = InputBox("Nombre del objeto:", "Buscar objeto")
-
-        ' InputBox returns an empty string on Cancel.
-        If NombreBuscado = "" Then
-            Exit Sub
-        End If
-
-        Dim Posicion As Integer = lstbox_OBJETOS.FindStringExact(NombreBuscado)
-        If Posicion = -1 Then
-            MsgBox("No existe ningún objeto con el nombre """ & NombreBuscado & """.", , "BUSCAR OBJETO")
-        Else
-            lstbox_OBJETOS.SelectedIndex = Posicion
-        End If
+        BuscarEnLista(lstbox_OBJETOS, "Nombre del objeto:", "Buscar objeto", "No existe ningún objeto con el nombre ")
     End Sub
 
 End Class

@@ -333,51 +333,15 @@ Partial Public Class Main
 
     ' These two menu items sit in the PSI menu despite their names.
     Private Sub OrdenarPSIsAscendente_Click(sender As Object, e As EventArgs) Handles ToolStripButton11.Click, OrdenarObjetosAlfabéticamenteAscendenteToolStripMenuItem1.Click
-        OrdenarPSIsAlfabeticamente(False)
+        OrdenarListaAlfabeticamente(lst_PSIS, False)
     End Sub
 
     Private Sub OrdenarPSIsDescendente_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click, OrdenarObjetosAlfabéticamenteDescendenteToolStripMenuItem1.Click
-        OrdenarPSIsAlfabeticamente(True)
-    End Sub
-
-    ''' <summary>
-    ''' Sorts the names in the list and selects again the PSI that was selected. The loader finds
-    ''' the PSI by name, so the new order changes no saved row.
-    ''' </summary>
-    Private Sub OrdenarPSIsAlfabeticamente(ByVal Descendente As Boolean)
-        Dim Seleccionado As Object = lst_PSIS.SelectedItem
-
-        Dim Nombres As New List(Of String)
-        For Each Nombre As String In lst_PSIS.Items
-            Nombres.Add(Nombre)
-        Next
-        Nombres.Sort(StringComparer.CurrentCultureIgnoreCase)
-        If Descendente Then
-            Nombres.Reverse()
-        End If
-
-        lst_PSIS.Items.Clear()
-        lst_PSIS.Items.AddRange(Nombres.ToArray)
-
-        If Seleccionado IsNot Nothing Then
-            lst_PSIS.SelectedItem = Seleccionado
-        End If
+        OrdenarListaAlfabeticamente(lst_PSIS, True)
     End Sub
 
     Private Sub BuscarPSI_Click(sender As Object, e As EventArgs) Handles ToolStripButton13.Click, BuscarPSIToolStripMenuItem.Click
-        Dim NombreBuscado As String = InputBox("Nombre del PSI:", "Buscar PSI")
-
-        ' InputBox returns an empty string on Cancel.
-        If NombreBuscado = "" Then
-            Exit Sub
-        End If
-
-        Dim Posicion As Integer = lst_PSIS.FindStringExact(NombreBuscado)
-        If Posicion = -1 Then
-            MsgBox("No existe ningún PSI con el nombre """ & NombreBuscado & """.", , "BUSCAR PSI")
-        Else
-            lst_PSIS.SelectedIndex = Posicion
-        End If
+        BuscarEnLista(lst_PSIS, "Nombre del PSI:", "Buscar PSI", "No existe ningún PSI con el nombre ")
     End Sub
 
     Private Sub GenerarCodigoPSI_Click(sender As Object, e As EventArgs) Handles Button11.Click, Button12.Click, Button13.Click
