@@ -1,4 +1,4 @@
-Module Module1
+Partial Module Module1
 
     ''' <summary>
     ''' Holds the text from the last successful call. A call with an empty name leaves it unchanged.

@@ -9,7 +9,7 @@ Imports System.Windows.Forms
 ''' Creates project databases and loads their rooms, objects and PSIs into the editor forms. All
 ''' state is shared through the public fields below.
 ''' </summary>
-Module Module2
+Partial Module Module2
 
     ''' <summary>
     ''' Path of the project file currently open. Every loader in this module builds its connection
