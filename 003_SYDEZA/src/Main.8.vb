@@ -6,8 +6,8 @@ Partial Public Class Main
     '----------------------------------------------------- NUEVAS LOCALIDADES, OBJETOS Y PSIS
 
     ''' <summary>
-    ''' Asks for the new room's name, adds its LOCALIDADES row, and
-    ''' selects it in lst_LOCALIDADES. The first room brings the room controls back.
+    ''' Asks for the new room's name and adds it (AñadirEntrada). The first room brings the room
+    ''' controls back.
     ''' </summary>
     Private Sub CrearNuevaLocalidad()
 
@@ -17,32 +17,7 @@ Partial Public Class Main
         NombreNuevaLocalidad = Replace(NombreNuevaLocalidad, """", "")
         NombreNuevaLocalidad = Replace(NombreNuevaLocalidad, "'", "")
 
-        ' InputBox returns an empty string on Cancel too, so nothing is created then.
-        If NombreNuevaLocalidad = "" Then
-            Exit Sub
-        End If
-
-        ' Rooms are found by name, so a second room with the same name could never be loaded.
-        If lst_LOCALIDADES.FindStringExact(NombreNuevaLocalidad) <> -1 Then
-            MsgBox("Ya existe una localidad con ese nombre. Inténtalo de nuevo con otro nombre.", , "LOCALIDAD DUPLICADA")
-            Exit Sub
-        End If
-
-        Dim strBase As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
-        Dim cnPracticas As New OleDb.OleDbConnection(strBase)
-        cnPracticas.Open()
-
-        ' Yes/No columns start False.
-        Dim mySQL As New OleDb.OleDbCommand("INSERT INTO LOCALIDADES (NombreLocalidad) VALUES (?)", cnPracticas)
-        mySQL.Parameters.AddWithValue("@NombreLocalidad", NombreNuevaLocalidad)
-        Dim myReader As OleDb.OleDbDataReader = mySQL.ExecuteReader(CommandBehavior.CloseConnection)
-        mySQL.Dispose()
-
-        cnPracticas.Close()
-
-        lst_LOCALIDADES.SelectedIndex = lst_LOCALIDADES.Items.Add(NombreNuevaLocalidad)
-
-        If lst_LOCALIDADES.Items.Count = 1 Then
+        If AñadirEntrada(lst_LOCALIDADES, NombreNuevaLocalidad, "LOCALIDADES", "NombreLocalidad", "Ya existe una localidad con ese nombre. Inténtalo de nuevo con otro nombre.", "LOCALIDAD DUPLICADA") Then
             MostrarControlesLocalidades()
         End If
 
@@ -56,31 +31,7 @@ Partial Public Class Main
 
         Dim NombreNuevoObjeto As String = InputBox("Nombre del nuevo objeto:", "Crear nuevo objeto")
 
-        ' Nombre is NOT NULL, and InputBox returns an empty string on Cancel too.
-        If NombreNuevoObjeto = "" Then
-            Exit Sub
-        End If
-
-        ' Objects are found by name, so a second object with the same name could never be loaded.
-        If lstbox_OBJETOS.FindStringExact(NombreNuevoObjeto) <> -1 Then
-            MsgBox("Ya existe un objeto con ese nombre. Inténtalo de nuevo con otro nombre.", , "OBJETO DUPLICADO")
-            Exit Sub
-        End If
-
-        Dim txtConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
-        Dim StarConn As New OleDb.OleDbConnection(txtConnection)
-        StarConn.Open()
-
-        Dim command As New OleDb.OleDbCommand("INSERT INTO OBJETOS (Nombre) VALUES (?)", StarConn)
-        command.Parameters.AddWithValue("@Nombre", NombreNuevoObjeto)
-        Dim dr As OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
-        command.Dispose()
-
-        StarConn.Close()
-
-        lstbox_OBJETOS.SelectedIndex = lstbox_OBJETOS.Items.Add(NombreNuevoObjeto)
-
-        If lstbox_OBJETOS.Items.Count = 1 Then
+        If AñadirEntrada(lstbox_OBJETOS, NombreNuevoObjeto, "OBJETOS", "Nombre", "Ya existe un objeto con ese nombre. Inténtalo de nuevo con otro nombre.", "OBJETO DUPLICADO") Then
             MostrarControlesObjetos()
         End If
 
@@ -93,35 +44,45 @@ Partial Public Class Main
 
         Dim NombreNuevoPSI As String = InputBox("Nombre del nuevo PSI:", "Crear nuevo PSI")
 
-        ' InputBox returns an empty string on Cancel too, so nothing is created then.
-        If NombreNuevoPSI = "" Then
-            Exit Sub
+        If AñadirEntrada(lst_PSIS, NombreNuevoPSI, "PSIS", "NombrePSI", "Ya existe un PSI con ese nombre. Inténtalo de nuevo con otro nombre.", "PSI DUPLICADO") Then
+            MostrarControlesPSIs()
         End If
 
-        ' PSIs are found by name, so a second PSI with the same name could never be loaded.
-        If lst_PSIS.FindStringExact(NombreNuevoPSI) <> -1 Then
-            MsgBox("Ya existe un PSI con ese nombre. Inténtalo de nuevo con otro nombre.", , "PSI DUPLICADO")
-            Exit Sub
+    End Sub
+
+    ''' <summary>
+    ''' Adds a row with the given name to the table (its Yes/No columns start False), adds the name
+    ''' to the list and selects it. Returns True when it is the list's first entry. An empty name
+    ''' (InputBox gives one on Cancel too) adds nothing, and so does a name the list already holds:
+    ''' rows are found by name, so a second one could never be loaded.
+    ''' </summary>
+    Private Function AñadirEntrada(ByVal Lista As ListBox, ByVal Nombre As String, ByVal Tabla As String, ByVal Columna As String, ByVal Duplicado As String, ByVal TituloDuplicado As String) As Boolean
+
+        If Nombre = "" Then
+            Return False
+        End If
+
+        If Lista.FindStringExact(Nombre) <> -1 Then
+            MsgBox(Duplicado, , TituloDuplicado)
+            Return False
         End If
 
         Dim txtConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
         Dim StarConn As New OleDb.OleDbConnection(txtConnection)
         StarConn.Open()
 
-        Dim command As New OleDb.OleDbCommand("INSERT INTO PSIS (NombrePSI) VALUES (?)", StarConn)
-        command.Parameters.AddWithValue("@NombrePSI", NombreNuevoPSI)
+        Dim command As New OleDb.OleDbCommand("INSERT INTO " & Tabla & " (" & Columna & ") VALUES (?)", StarConn)
+        command.Parameters.AddWithValue("@Nombre", Nombre)
         Dim dr As OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
         command.Dispose()
 
         StarConn.Close()
 
-        lst_PSIS.SelectedIndex = lst_PSIS.Items.Add(NombreNuevoPSI)
+        Lista.SelectedIndex = Lista.Items.Add(Nombre)
 
-        If lst_PSIS.Items.Count = 1 Then
-            MostrarControlesPSIs()
-        End If
+        Return Lista.Items.Count = 1
 
-    End Sub
+    End Function
 
     '----------------------------------------------------- TEXTOS
 
