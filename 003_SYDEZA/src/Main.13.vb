@@ -29,22 +29,6 @@ Partial Public Class Main
         End If
     End Sub
 
-    ''' <summary>
-    ''' Fills the PSI-location list from the LOCALIDADES table when it opens.
-    ''' </summary>
-    Private Sub cbo_LOCALIZACION_PSI_DropDown(sender As Object, e As EventArgs) Handles cbo_LOCALIZACION_PSI.DropDown
-        Dim cnn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase)
-        cnn.Open()
-        Dim rd As OleDb.OleDbDataReader = New OleDb.OleDbCommand("SELECT * FROM LOCALIDADES", cnn).ExecuteReader(CommandBehavior.CloseConnection)
-        cbo_LOCALIZACION_PSI.Items.Clear()
-        cbo_LOCALIZACION_PSI.Items.Add("fuera de escena")
-        cbo_LOCALIZACION_PSI.Items.Add("aquí")
-        Do Until rd.Read = False
-            cbo_LOCALIZACION_PSI.Items.Add(rd("NombreLocalidad").ToString)
-        Loop
-        rd.Close()
-    End Sub
-
     Private Sub cbo_LOCALIZACION_PSI_LostFocus(sender As Object, e As EventArgs) Handles cbo_LOCALIZACION_PSI.LostFocus
         EjecutarSQLPSI("UPDATE PSIS SET PSIS.LocalizacionPSI = ? WHERE PSIS.NombrePSI = ?", cbo_LOCALIZACION_PSI.Text, txt_Nombre_PSI.Text)
     End Sub

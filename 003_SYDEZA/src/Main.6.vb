@@ -456,9 +456,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Fills the object-location list from the LOCALIDADES table when it opens.
+    ''' Fills the object-location list, or the PSI's, from the LOCALIDADES table when it opens.
     ''' </summary>
-    Private Sub cbo_LOCALIZACION_OBJETO_DropDown(sender As Object, e As EventArgs) Handles cbo_LOCALIZACION_OBJETO.DropDown
+    Private Sub cbo_LOCALIZACION_OBJETO_DropDown(sender As Object, e As EventArgs) Handles cbo_LOCALIZACION_OBJETO.DropDown, cbo_LOCALIZACION_PSI.DropDown
+        Dim Lista As ComboBox = CType(sender, ComboBox)
         Dim rd As OleDb.OleDbDataReader
         Dim cmd As OleDb.OleDbCommand
         Dim cnn As OleDb.OleDbConnection
@@ -470,14 +471,14 @@ Partial Public Class Main
         rd = cmd.ExecuteReader(CommandBehavior.CloseConnection)
         ' The list is rebuilt each time it drops down, so locations added since the last opening
         ' appear. Rows that repeat a name are each added.
-        cbo_LOCALIZACION_OBJETO.Items.Clear()
+        Lista.Items.Clear()
         ' The two fixed entries always come first, ahead of every stored location. If LOCALIDADES
         ' is empty, only these two are offered.
-        cbo_LOCALIZACION_OBJETO.Items.Add("fuera de escena")
-        cbo_LOCALIZACION_OBJETO.Items.Add("aquí")
+        Lista.Items.Add("fuera de escena")
+        Lista.Items.Add("aquí")
         Do Until rd.Read = False
             ' Every row of LOCALIDADES must have a NombreLocalidad column, or this read throws.
-            cbo_LOCALIZACION_OBJETO.Items.Add(rd("NombreLocalidad").ToString)
+            Lista.Items.Add(rd("NombreLocalidad").ToString)
         Loop
         ' Because of CloseConnection, closing the reader here also closes cnn.
         rd.Close()
