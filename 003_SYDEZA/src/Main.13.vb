@@ -33,6 +33,31 @@ Partial Public Class Main
         EjecutarSQLPSI("UPDATE PSIS SET PSIS.LocalizacionPSI = ? WHERE PSIS.NombrePSI = ?", cbo_LOCALIZACION_PSI.Text, txt_Nombre_PSI.Text)
     End Sub
 
+    ''' <summary>
+    ''' The button's text is the TipoPSI the loader reads back. Only the user's choice raises Click.
+    ''' </summary>
+    Private Sub TipoPSI_Click(sender As Object, e As EventArgs) Handles rbt_Hombre.Click, rbt_Mujer.Click, rbt_Animal.Click
+        EjecutarSQLPSI("UPDATE PSIS SET PSIS.TipoPSI = ? WHERE PSIS.NombrePSI = ?", CType(sender, RadioButton).Text, txt_Nombre_PSI.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Each box keeps its text in the PSIS column at the same place in Columnas.
+    ''' </summary>
+    Private Sub TextoPSI_LostFocus(sender As Object, e As EventArgs) Handles txt_PSI_NOMBRE_IMPRESO.LostFocus, txt_PSI_APARIENCIA_INICIAL.LostFocus, txt_PSI_DESCRIPCION_INICIAL.LostFocus, txt_PSI_DESCRIPCION_UNA_VEZ_EXAMINADO.LostFocus
+        Dim Cajas() As TextBox = {txt_PSI_NOMBRE_IMPRESO, txt_PSI_APARIENCIA_INICIAL, txt_PSI_DESCRIPCION_INICIAL, txt_PSI_DESCRIPCION_UNA_VEZ_EXAMINADO}
+        Dim Columnas() As String = {"NombreImpresoPSI", "AparienciaInicialPSI", "DescripcionInicialPSI", "DescripcionPSIunavezexaminado"}
+        EjecutarSQLPSI("UPDATE PSIS SET PSIS." & Columnas(Array.IndexOf(Cajas, sender)) & " = ? WHERE PSIS.NombrePSI = ?", CType(sender, TextBox).Text, txt_Nombre_PSI.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the name on the topics, random-replies and predefined-replies pages.
+    ''' </summary>
+    Private Sub txt_Nombre_PSI_TextChanged(sender As Object, e As EventArgs) Handles txt_Nombre_PSI.TextChanged
+        txt_PSI_TOPICOS_TABULADOS.Text = txt_Nombre_PSI.Text
+        txt_PSI_PRE_RESPUESTAS_ALEATORIAS.Text = txt_Nombre_PSI.Text
+        txt_PSI_RESP_PREDEFINIDAS.Text = txt_Nombre_PSI.Text
+    End Sub
+
     Private Sub txt_PSI_OBJETO_QUE_SE_LE_DA_TextChanged(sender As Object, e As EventArgs) Handles txt_PSI_OBJETO_QUE_SE_LE_DA.TextChanged
         ' No column keeps it: ListarPsis and ListarTodosLosPSIs read the box itself.
     End Sub
@@ -73,6 +98,9 @@ Partial Public Class Main
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        If lsb_PSIS_TOPICO.SelectedIndex = -1 Then
+            Exit Sub
+        End If
         AbrirAñadirTopicosYRespuestas("MODIFICAR", CStr(lsb_PSIS_TOPICO.SelectedItem), CStr(lsb_PSIS_RESPUESTA.SelectedItem))
     End Sub
 
@@ -279,8 +307,8 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Passes the selected topic and its reply into this PSI's topics, as AñadirTopicosYRespuestas
-    ''' adds one.
+    ''' Passes the selected topic, its reply and its synonyms into this PSI's topics, as
+    ''' AñadirTopicosYRespuestas adds one.
     ''' </summary>
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         If TopicoPredefinidoSeleccionado() Is Nothing Or txt_Nombre_PSI.Text = "" Then
@@ -290,6 +318,7 @@ Partial Public Class Main
         lsb_PSIS_TOPICO.Items.Add(txt_TOPICO_RESPUESTA_PREDEFINIDA.Text)
         lsb_PSIS_RESPUESTA.Items.Add(rtxt_RESPUESTAS_PREDEFINIDAS.Text)
         EjecutarSQLPSI("INSERT INTO PSIS_TOPICOS_TABULADOS (PSI, Topico, Respuesta) VALUES (?, ?, ?)", txt_Nombre_PSI.Text, txt_TOPICO_RESPUESTA_PREDEFINIDA.Text, rtxt_RESPUESTAS_PREDEFINIDAS.Text)
+        EjecutarSQLPSI("INSERT INTO PSIS_SINONIMOS_TOPICOS (PSI, Topico, Sinonimo) SELECT ?, ?, Sinonimo FROM PSIS_SINONIMOS_RESPUESTAS_PREDEFINIDAS WHERE Topico = ?", txt_Nombre_PSI.Text, txt_TOPICO_RESPUESTA_PREDEFINIDA.Text, TopicoPredefinidoSeleccionado().Text)
     End Sub
 
     '----------------------------------------------------- GRÁFICO
@@ -328,7 +357,7 @@ Partial Public Class Main
         BuscarEnLista(lst_PSIS, "Nombre del PSI:", "Buscar PSI", "No existe ningún PSI con el nombre ")
     End Sub
 
-    Private Sub GenerarCodigoPSI_Click(sender As Object, e As EventArgs) Handles Button11.Click, Button12.Click, Button13.Click
+    Private Sub GenerarCodigoPSI_Click(sender As Object, e As EventArgs) Handles btn_PSIS_VER_TEXTO.Click, Button11.Click, Button12.Click, Button13.Click
         Call ListarPsis()
     End Sub
 

@@ -174,9 +174,9 @@ Partial Module Module1
             If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 = 0 Then
             Else
                 For i = 0 To Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1
-                    If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Item(i) <> "" And i <> Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 2 Then
+                    If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Item(i) <> "" And i <> Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 Then
                         Propiedades_Psis = Propiedades_Psis & Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Item(i) & "[or]"
-                    ElseIf Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 2 = i Then
+                    ElseIf Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 = i Then
                         Propiedades_Psis = Propiedades_Psis & Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Item(i)
                     End If
                 Next

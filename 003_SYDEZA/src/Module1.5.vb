@@ -162,9 +162,9 @@ Partial Module Module1
                 If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 = 0 Then
                 Else
                     For h = 0 To Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1
-                        If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items(h) <> "" And Not h = Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 2 Then
+                        If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items(h) <> "" And Not h = Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 Then
                             Propiedades_Psis &= Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items(h) & "[or]"
-                        ElseIf Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 2 = h Then
+                        ElseIf Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 = h Then
                             Propiedades_Psis &= Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items(h)
                         End If
                     Next

@@ -194,6 +194,8 @@ Public Class PsisTests
         Assert.That(m.lsb_PSIS_TOPICO.Items, [Is].EqualTo({"Hola"}))
         Assert.That(Leer(ruta, "SELECT PSI || ':' || Topico || ':' || Respuesta FROM PSIS_TOPICOS_TABULADOS"), [Is].EqualTo("Farero:Hola:Hola, forastero"))
         Assert.That(Leer(ruta, "SELECT COUNT(*) FROM PSIS_SINONIMOS_RESPUESTAS_PREDEFINIDAS WHERE Topico = 'Hola' AND Sinonimo = 'Buenas'"), [Is].EqualTo("1"))
+        ' The topic's synonyms, seeded and added, come with it into the PSI's text.
+        Assert.That(Listado(m.Button13), [Does].Contain(" or ""Qué tal""").And.Contain(" or ""Buenas"""))
 
         Dialogos.Responder("Oficios", "Trabajo")
         Dialogos.Disparar(m.Button14, "Click")
@@ -203,6 +205,58 @@ Public Class PsisTests
         Dialogos.Disparar(m.Button16, "Click")
         Dim categorias = tvw.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToList()
         Assert.That(categorias, [Does].Contain("Oficios").And.Not.Contain("Despedida"))
+    End Sub
+
+    <Test>
+    Public Sub ModificarSinTopicoSeleccionadoNoCambiaNada()
+        Dim m = Dialogos.Ventana()
+        Dim ruta = JuegoConPSIs("Otro", "Farero")
+        Topico(m.btn_AÑADIR_TOPICOS, "luz", "Se apagó")
+        m.lsb_PSIS_TOPICO.SelectedIndex = 0
+        ' Another PSI, with no topic selected; the answer queued for the dialog stays unused.
+        m.lst_PSIS.SelectedItem = "Otro"
+        Topico(m.Button8, "mar", "Bravo")
+        Dialogos.Respuestas.Clear()
+        Assert.That(m.lsb_PSIS_TOPICO.Items, [Is].Empty)
+        Assert.That(Leer(ruta, "SELECT group_concat(PSI || ':' || Topico || ':' || Respuesta) FROM PSIS_TOPICOS_TABULADOS"), [Is].EqualTo("Farero:luz:Se apagó"))
+    End Sub
+
+    <Test>
+    Public Sub ElTipoYLosTextosDelPSISeGuardanYSeLeenAlReabrir()
+        Dim m = Dialogos.Ventana()
+        Dim ruta = JuegoConPSIs("Farero", "Vigía")
+        Assert.That({m.txt_PSI_TOPICOS_TABULADOS.Text, m.txt_PSI_PRE_RESPUESTAS_ALEATORIAS.Text, m.txt_PSI_RESP_PREDEFINIDAS.Text}, [Is].All.EqualTo("Vigía"))
+        Dialogos.Disparar(m.rbt_Animal, "Click")
+        Dim cajas = {m.txt_PSI_NOMBRE_IMPRESO, m.txt_PSI_APARIENCIA_INICIAL, m.txt_PSI_DESCRIPCION_INICIAL, m.txt_PSI_DESCRIPCION_UNA_VEZ_EXAMINADO}
+        For Each caja In cajas
+            caja.Text = caja.Name
+            Dialogos.Disparar(caja, "LostFocus")
+        Next
+        m.lst_PSIS.SelectedItem = "Farero"
+        Dialogos.Disparar(m.rbt_Mujer, "Click")
+        Assert.That(m.txt_PSI_TOPICOS_TABULADOS.Text, [Is].EqualTo("Farero"))
+        Assert.That(cajas.Select(Function(c) c.Text), [Is].All.Empty)
+        m.lst_PSIS.SelectedItem = "Vigía"
+        Assert.That(m.rbt_Animal.Checked)
+        Assert.That(cajas.Select(Function(c) c.Text), [Is].EqualTo(cajas.Select(Function(c) c.Name)))
+
+        Dialogos.Abrir(ruta)
+        Assert.That(m.rbt_Mujer.Checked)
+        Dim texto = Listado(m.ToolStripButton19)
+        Assert.That(texto, [Does].Contain("Farero is a woman.").And.Contain("Vigía is an animal."))
+        Assert.That(texto, [Does].Contain("The printed name is ""txt_PSI_NOMBRE_IMPRESO"".").And.Contain("The initial appearance is ""txt_PSI_APARIENCIA_INICIAL"".").And.Contain("The description is ""[if unexamined]txt_PSI_DESCRIPCION_INICIAL[else]txt_PSI_DESCRIPCION_UNA_VEZ_EXAMINADO""."))
+    End Sub
+
+    <Test>
+    Public Sub GenerarDePropiedadesYListarTodosSeparanLasPreRespuestasConOr()
+        Dim m = Dialogos.Ventana()
+        JuegoConPSIs("Farero")
+        Dialogos.Responder("A", "B", "C")
+        For i = 1 To 3
+            Dialogos.Disparar(m.btn_AÑADIR_PRE_RESPUESTA_ALEATORIA, "Click")
+        Next
+        Assert.That(Listado(m.btn_PSIS_VER_TEXTO), [Does].Contain("PROPIEDADES DEL PSI: Farero").And.Contain("[one of]A[or]B[or]C[in random order]"))
+        Assert.That(Listado(m.ToolStripButton19), [Does].Contain("[one of]A[or]B[or]C[in random order]"))
     End Sub
 
     <Test>
