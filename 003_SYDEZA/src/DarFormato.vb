@@ -278,10 +278,13 @@ Public Class DarFormato
     End Sub
 
     Private Sub SeleccionarCopiarYCerrarTextoFormatoINFORMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeleccionarCopiarYCerrarTextoFormatoINFORMToolStripMenuItem.Click, ToolStripButtonSeleccionarCopiarYCerrarFormatoInform.Click
-        If rtxt_CON_FORMATO_INFORM.Text <> "" Then
-            ' Copies everything except the final character. If the text is exactly one character
-            ' long, the string passed is empty, SetText throws, and Close is not reached.
-            Clipboard.SetText(Microsoft.VisualBasic.Left(rtxt_CON_FORMATO_INFORM.Text, Len(rtxt_CON_FORMATO_INFORM.Text) - 1))
+        ' Copies the whole text, less the line end the conversion may leave at its end.
+        Dim Texto As String = rtxt_CON_FORMATO_INFORM.Text
+        If Texto.EndsWith(vbLf) Then
+            Texto = Microsoft.VisualBasic.Left(Texto, Len(Texto) - 1)
+        End If
+        If Texto <> "" Then
+            Clipboard.SetText(Texto)
         End If
         Me.Close()
 

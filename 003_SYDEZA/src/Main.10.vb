@@ -121,6 +121,16 @@ Partial Public Class Main
         End If
     End Sub
 
+    ''' <summary>
+    ''' The fonts of the annotations (Label77), subtitles (Label80) and room names (Label92).
+    ''' </summary>
+    Private Sub FuenteDelMapa_Click(sender As Object, e As EventArgs) Handles Button3.Click, Button4.Click, Button5.Click
+        Dim Etiqueta As Label = If(sender Is Button3, Label77, If(sender Is Button4, Label80, Label92))
+        If FontDialog1.ShowDialog() = DialogResult.OK Then
+            Etiqueta.Text = FontDialog1.Font.Name
+        End If
+    End Sub
+
     Private Sub btn_VER_TEXTO_MAPA_Click(sender As Object, e As EventArgs) Handles btn_VER_TEXTO_MAPA.Click
         Call ListarPropiedadesDelMapa()
     End Sub
@@ -140,9 +150,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' The new verb is understood as the command chosen in the list.
+    ''' The new verb is understood as the command chosen in the list; a change to either rebuilds
+    ''' the line.
     ''' </summary>
-    Private Sub cbo_NUEVA_ACCION_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_NUEVA_ACCION.SelectedIndexChanged
+    Private Sub cbo_NUEVA_ACCION_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbo_NUEVA_ACCION.SelectedIndexChanged, txt_VERBO_EN_INFINITIVO.TextChanged
         rtxt_NUEVA_ACCION.Text = "Understand the command """ & txt_VERBO_EN_INFINITIVO.Text & """ as """ & LCase(cbo_NUEVA_ACCION.Text) & """."
     End Sub
 End Class

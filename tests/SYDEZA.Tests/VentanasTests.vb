@@ -33,6 +33,18 @@ Public Class VentanasTests
         Assert.That(m.lbl_FUENTE_MAPA.Text, [Is].EqualTo(elegida))
         elegida = ElegirFuente(m.btn_FUENTE_DEL_TÍTULO, 2)
         Assert.That(m.lbl_FUENTE_DEL_TÍTULO.Text, [Is].EqualTo(elegida))
+        ' Annotations, subtitles and room names: each button sets its own label, which the map reads.
+        Dim botones = {m.Button3, m.Button4, m.Button5}
+        Dim etiquetas = {m.Label77, m.Label80, m.Label92}
+        Dim elegidas = {ElegirFuente(m.Button3, 3), ElegirFuente(m.Button4, 4), ElegirFuente(m.Button5, 5)}
+        Dim texto = ""
+        AlAbrirse(Sub(f) texto = CType(f, ListarProp).Rtxt_Propiedades_Objetos.Text)
+        Dialogos.Disparar(m.btn_VER_TEXTO_MAPA, "Click")
+        For i = 0 To 2
+            Assert.That(etiquetas(i).Text, [Is].EqualTo(elegidas(i)), botones(i).Name)
+        Next
+        Assert.That(texto, [Does].Contain("annotation-font set to """ & elegidas(0) & """.").And.Contain("subtitle-font set to """ & elegidas(1) & """."))
+        Assert.That(texto, [Does].Match("room-name-font[^\n]* set to """ & elegidas(2) & """\."))
     End Sub
 
     <Test>
@@ -93,7 +105,17 @@ Public Class VentanasTests
                   End Sub)
         Module2.DarFormatoTexto()
         Assert.That(resultado, [Is].EqualTo("[Bold type]uno[Roman type] [Italic type]dos[Roman type] tres."))
-        Assert.That(copiado, [Does].StartWith("[Bold type]uno[Roman type] [Italic type]dos[Roman type] tres"))
+        Assert.That(copiado, [Is].EqualTo(resultado))
+        ' A one-character text is copied too, and the window closes.
+        AlAbrirse(Sub(f)
+                      Dim d = CType(f, DarFormato)
+                      d.rtxt_CON_FORMATO.Text = "a"
+                      d.ToolStripButtonSeleccionarCopiarYCerrarFormatoInform.PerformClick()
+                      copiado = Clipboard.GetText()
+                      Assert.That(d.Visible, [Is].False)
+                  End Sub)
+        Module2.DarFormatoTexto()
+        Assert.That(copiado, [Is].EqualTo("a"))
     End Sub
 
     <Test>
@@ -103,6 +125,8 @@ Public Class VentanasTests
         m.cbo_NUEVA_ACCION.SelectedIndex = -1
         m.cbo_NUEVA_ACCION.SelectedItem = "Coger"
         Assert.That(m.rtxt_NUEVA_ACCION.Text, [Is].EqualTo("Understand the command ""agarrar"" as ""coger""."))
+        m.txt_VERBO_EN_INFINITIVO.Text = "asir"
+        Assert.That(m.rtxt_NUEVA_ACCION.Text, [Is].EqualTo("Understand the command ""asir"" as ""coger""."))
     End Sub
 
     <Test>
