@@ -169,9 +169,8 @@ Partial Module Module1
             Propiedades_Psis = Propiedades_Psis & "say " & Chr(34) & "[Italic type]'[respuesta entry]'[Roman type]" & Chr(34) & "." & vbLf & vbLf
             Propiedades_Psis = (Propiedades_Psis & "Instead of asking " & Main.txt_Nombre_PSI.Text & " about a topic listed in the Table of Respuestas de " & Main.txt_Nombre_PSI.Text & ":" & vbLf)
             Propiedades_Psis = Propiedades_Psis & "say " & Chr(34) & "[Bold type][one of]"
-            ' With zero or one items, nothing is placed between "[one of]" and "[in random
-            ' order]".
-            If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 = 0 Then
+            ' With no items, nothing is placed between "[one of]" and "[in random order]".
+            If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count = 0 Then
             Else
                 For i = 0 To Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1
                     If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Item(i) <> "" And i <> Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 Then

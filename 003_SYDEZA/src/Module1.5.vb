@@ -157,9 +157,8 @@ Partial Module Module1
                 Propiedades_Psis &= "say ""[Italic type]'[respuesta entry]'[Roman type]""." & vbLf & vbLf
                 Propiedades_Psis &= "Instead of asking " + Main.txt_Nombre_PSI.Text + " about a topic listed in the Table of Respuestas de " + Main.txt_Nombre_PSI.Text + ":" & vbLf
                 Propiedades_Psis &= "say ""[Bold type][one of]"
-                ' With exactly one pre-reply, nothing is written between [one of] and [in random
-                ' order].
-                If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 = 0 Then
+                ' With no pre-reply, nothing is written between [one of] and [in random order].
+                If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count = 0 Then
                 Else
                     For h = 0 To Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1
                         If Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items(h) <> "" And Not h = Main.lsb_PRE_RESPUESTAS_ALEATORIAS.Items.Count - 1 Then

@@ -256,7 +256,11 @@ Public Class PsisTests
             Dialogos.Disparar(m.btn_AÑADIR_PRE_RESPUESTA_ALEATORIA, "Click")
         Next
         Assert.That(Listado(m.btn_PSIS_VER_TEXTO), [Does].Contain("PROPIEDADES DEL PSI: Farero").And.Contain("[one of]A[or]B[or]C[in random order]"))
-        Assert.That(Listado(m.ToolStripButton19), [Does].Contain("[one of]A[or]B[or]C[in random order]"))
+        Dialogos.Responder("Perro", "Guau")
+        Dialogos.Disparar(m.ToolStripButtonNUEVO_PSI, "Click")
+        Dialogos.Disparar(m.btn_AÑADIR_PRE_RESPUESTA_ALEATORIA, "Click")
+        Assert.That(Listado(m.btn_PSIS_VER_TEXTO), [Does].Contain("[one of]Guau[in random order]"))
+        Assert.That(Listado(m.ToolStripButton19), [Does].Contain("[one of]A[or]B[or]C[in random order]").And.Contain("[one of]Guau[in random order]"))
     End Sub
 
     <Test>

@@ -16,7 +16,7 @@ Public Class VentanasTests
         Dim elegida = ""
         AlAbrirse(Sub(f)
                       Dim familias = Dialogos.Controles(f).OfType(Of ListBox).Last()
-                      familias.SelectedIndex = indice
+                      familias.SelectedIndex = indice Mod familias.Items.Count
                       elegida = familias.Text
                       Dialogos.Boton(f, "OK").PerformClick()
                   End Sub)
