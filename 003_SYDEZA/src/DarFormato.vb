@@ -44,11 +44,17 @@ Public Class DarFormato
         numero3 = InStr(rtxt_CON_FORMATO_INFORM.Text, cadena_BUSCAR0)
 
 
-        ' This skips the header up to and including the first "\f0\fs" plus 3 more characters, a
-        ' two-digit size and its space ("\f0\fs24 " is 9 characters). For example, a match at
-        ' position 120 keeps the text from position 129. If nothing is found, numero3 is 0 and
-        ' only the first 8 characters are dropped.
-        rtxt_CON_FORMATO_INFORM.Text = Mid(rtxt_CON_FORMATO_INFORM.Text, numero3 + 9)
+        ' This skips the header up to and including the first "\f0\fs" and its two-digit size
+        ' ("\f0\fs24" is 8 characters), with the space after it if there is one. A "\b" or "\i"
+        ' written right after the size is left to the replacements below. For example, a match at
+        ' position 120 keeps the text from position 128 or 129. If nothing is found, numero3 is 0
+        ' and only the first 7 or 8 characters are dropped.
+        rtxt_CON_FORMATO_INFORM.Text = Mid(rtxt_CON_FORMATO_INFORM.Text, numero3 + If(Mid(rtxt_CON_FORMATO_INFORM.Text, numero3 + 8, 1) = " ", 9, 8))
+        ' A text that ends with no "\par" is closed by a bare "}", which is dropped; an escaped "\}"
+        ' is the author's own.
+        If rtxt_CON_FORMATO_INFORM.Text.EndsWith("}") And Not rtxt_CON_FORMATO_INFORM.Text.EndsWith("\}") Then
+            rtxt_CON_FORMATO_INFORM.Text = Microsoft.VisualBasic.Left(rtxt_CON_FORMATO_INFORM.Text, Len(rtxt_CON_FORMATO_INFORM.Text) - 1)
+        End If
 
         ' The cut above also removes the opening style word, so the starting style is restored as
         ' a tag. If both bold and italic occur, the italic tag ends up in front of the bold tag.
@@ -200,27 +206,34 @@ Public Class DarFormato
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         ' Each style button replaces the whole selection font, so bold and italic cannot be
         ' combined. The family used here differs from the one set in the TextChanged handler.
+        ' Setting the selection font raises no TextChanged, so the conversion is run here.
         rtxt_CON_FORMATO.SelectionFont = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Bold)
+        RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         rtxt_CON_FORMATO.SelectionFont = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Italic)
+        RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         rtxt_CON_FORMATO.SelectionFont = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Regular)
+        RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub NegritaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NegritaToolStripMenuItem.Click
         rtxt_CON_FORMATO.SelectionFont = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Bold)
+        RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub ItálicaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItálicaToolStripMenuItem.Click
         rtxt_CON_FORMATO.SelectionFont = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Italic)
+        RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub NormalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalToolStripMenuItem.Click
         rtxt_CON_FORMATO.SelectionFont = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Regular)
+        RichTextBox1_TextChanged(sender, e)
     End Sub
 
     Private Sub rtxt_CON_FORMATO_INFORM_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtxt_CON_FORMATO_INFORM.TextChanged

@@ -119,6 +119,27 @@ Public Class VentanasTests
     End Sub
 
     <Test>
+    Public Sub DarFormatoMuestraElEstiloAlElegirloYSinRestosDelRTF()
+        Dialogos.Ventana()
+        Dim resultados As New List(Of String)
+        AlAbrirse(Sub(f)
+                      Dim d = CType(f, DarFormato)
+                      d.rtxt_CON_FORMATO.Text = "Hola amigo mio."
+                      d.rtxt_CON_FORMATO.Select(0, 4)
+                      d.NegritaToolStripMenuItem.PerformClick()
+                      d.rtxt_CON_FORMATO.Select(5, 5)
+                      d.ItálicaToolStripMenuItem.PerformClick()
+                      resultados.Add(d.rtxt_CON_FORMATO_INFORM.Text)
+                      d.rtxt_CON_FORMATO.Select(14, 1)
+                      d.rtxt_CON_FORMATO.SelectedText = ""
+                      resultados.Add(d.rtxt_CON_FORMATO_INFORM.Text)
+                      d.Close()
+                  End Sub)
+        Module2.DarFormatoTexto()
+        Assert.That(resultados, [Is].EqualTo({"[Bold type]Hola[Roman type] [Italic type]amigo[Roman type] mio.", "[Bold type]Hola[Roman type] [Italic type]amigo[Roman type] mio"}))
+    End Sub
+
+    <Test>
     Public Sub UnaNuevaAccionSeEntiendeComoLaElegida()
         Dim m = Dialogos.Ventana()
         m.txt_VERBO_EN_INFINITIVO.Text = "agarrar"
