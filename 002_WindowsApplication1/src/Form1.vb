@@ -8,7 +8,7 @@ Public Class Form1
         MsgBox("El nombre de la aventura es: " & NombreFicheroJhi)
         nuevofichero.DefaultExt = "Jhi"
         nuevofichero.AddExtension = True
-        nuevofichero.CheckFileExists = True
+        nuevofichero.CheckFileExists = False
         nuevofichero.CheckPathExists = True
         ' The title becomes the suggested file name, so "Cueva" is saved as "Cueva.Jhi".
         nuevofichero.FileName = NombreFicheroJhi

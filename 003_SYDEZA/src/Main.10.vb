@@ -84,7 +84,12 @@ Partial Public Class Main
 
         If dlgAbrir.ShowDialog() = DialogResult.OK Then
             lbl_RUTA_DEL_GRAFICO_INICIO.Text = dlgAbrir.SafeFileName
-            PictureBox_GRAFICO_INICIO.Image = Image.FromFile(dlgAbrir.FileName)
+            Try
+                PictureBox_GRAFICO_INICIO.Image = Image.FromFile(dlgAbrir.FileName)
+            Catch ex As System.Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             GuardarEnInicio("Gráfico", dlgAbrir.SafeFileName)
             GuardarEnInicio("RutaDelGráfico", dlgAbrir.FileName)
         End If

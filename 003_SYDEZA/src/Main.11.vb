@@ -90,7 +90,12 @@ Partial Public Class Main
             ficheroGraficoLocalidad = dlgAbrir.FileName
 
             lbl_RUTA_DEL_GRAFICO_LOCALIDAD.Text = dlgAbrir.SafeFileName
-            PictureBox_GRAFICO_LOCALIDAD.Image = Image.FromFile(ficheroGraficoLocalidad)
+            Try
+                PictureBox_GRAFICO_LOCALIDAD.Image = Image.FromFile(ficheroGraficoLocalidad)
+            Catch ex As System.Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
 
             GuardarCampoLocalidad("Gráfico", lbl_RUTA_DEL_GRAFICO_LOCALIDAD.Text)
             GuardarCampoLocalidad("RutaDelGráfico", ficheroGraficoLocalidad)

@@ -109,7 +109,12 @@ Partial Public Class Main
 
         If dlgAbrir.ShowDialog() = DialogResult.OK Then
             lbl_RUTA_DEL_GRAFICO_OBJETOS.Text = dlgAbrir.SafeFileName
-            PictureBox_GRAFICO_OBJETOS.Image = Image.FromFile(dlgAbrir.FileName)
+            Try
+                PictureBox_GRAFICO_OBJETOS.Image = Image.FromFile(dlgAbrir.FileName)
+            Catch ex As System.Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
 
             GuardarCampoObjeto("GráficoObjeto", lbl_RUTA_DEL_GRAFICO_OBJETOS.Text)
             GuardarCampoObjeto("RutaGráficoObjeto", dlgAbrir.FileName)

@@ -331,7 +331,12 @@ Partial Public Class Main
 
         If dlgAbrir.ShowDialog() = DialogResult.OK Then
             lbl_RUTA_DEL_GRAFICO_PSIs.Text = dlgAbrir.SafeFileName
-            PictureBox_GRAFICO_PSIS.Image = Image.FromFile(dlgAbrir.FileName)
+            Try
+                PictureBox_GRAFICO_PSIS.Image = Image.FromFile(dlgAbrir.FileName)
+            Catch ex As System.Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             EjecutarSQLPSI("UPDATE PSIS SET PSIS.GraficoPSI = ?, PSIS.RutaGraficoPSI = ? WHERE PSIS.NombrePSI = ?", lbl_RUTA_DEL_GRAFICO_PSIs.Text, dlgAbrir.FileName, txt_Nombre_PSI.Text)
         End If
     End Sub

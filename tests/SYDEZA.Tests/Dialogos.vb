@@ -69,7 +69,8 @@ Public Module Dialogos
     End Function
 
     Private Sub Atender(sender As Object, e As EventArgs)
-        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+        ' The newest modal form goes first: it is the one that blocks the others.
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).Reverse().ToList()
             Dim tipo = f.GetType().FullName
             If tipo.EndsWith("MessageBoxForm") Then
                 Mensajes.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
@@ -84,7 +85,8 @@ Public Module Dialogos
                     Boton(f, "Cancel").PerformClick()
                 Else
                     Controles(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ruta
-                    Boton(f, "Save", "Open").PerformClick()
+                    ' Pressed after this tick, so that a message the dialog shows is answered by the next.
+                    f.BeginInvoke(New MethodInvoker(AddressOf Boton(f, "Save", "Open").PerformClick))
                 End If
             ElseIf tipo = "System.Windows.Forms.Form" Then
                 Dim texto = CStr(Respuestas.Dequeue())

@@ -155,6 +155,13 @@ Public Class LocalidadesTests
         Assert.That(m.lbl_RUTA_DEL_GRAFICO_LOCALIDAD.Text, [Is].EqualTo(IO.Path.GetFileName(grafico)))
         Assert.That(m.PictureBox_GRAFICO_LOCALIDAD.ImageLocation, [Is].EqualTo(grafico))
 
+        ' A file that is no picture is refused with a message, and the saved picture stays.
+        Dim texto = IO.Path.ChangeExtension(grafico, ".txt")
+        IO.File.WriteAllText(texto, "Playa")
+        Dialogos.Responder(texto)
+        Dialogos.Disparar(m.PictureBox_GRAFICO_LOCALIDAD, "Click")
+        Assert.That(Localidad(ruta, "RutaDelGráfico", "Playa"), [Is].EqualTo(grafico))
+
         Dialogos.Disparar(m.btn_ELIMINAR_GRAFICO_LOCALIDAD, "Click")
         Assert.That(m.PictureBox_GRAFICO_LOCALIDAD.Image, [Is].Null)
         Assert.That(m.lbl_RUTA_DEL_GRAFICO_LOCALIDAD.Text, [Is].Empty)

@@ -11,9 +11,18 @@ Public Class WindowsApplication1Tests
                                               Dialogos.Boton(d, "Cancel").PerformClick()
                                           End Sub, Action(Of Form)))
         f.NuevoFicheroJhiToolStripMenuItem.PerformClick()
-        f.Close()
         Assert.That(Dialogos.Mensajes.Last(), [Is].EqualTo("El nombre de la aventura es: Cueva"))
         Assert.That(propuesto, [Is].EqualTo("Cueva"))
         Assert.That(f.NombreFicheroJhi, [Is].EqualTo("Cueva"))
+
+        ' A name of a file not made yet is taken at once; the queued Cancel is left unused.
+        Dialogos.Mensajes.Clear()
+        Dialogos.Responder("Faro", IO.Path.Combine(IO.Path.GetTempPath(), "sydeza-" & Guid.NewGuid().ToString("N") & ".Jhi"),
+                           CType(Sub(d As Form) Dialogos.Boton(d, "Cancel").PerformClick(), Action(Of Form)))
+        f.NuevoFicheroJhiToolStripMenuItem.PerformClick()
+        f.Close()
+        Assert.That(Dialogos.Respuestas.Count, [Is].EqualTo(1))
+        Dialogos.Respuestas.Clear()
+        Assert.That(Dialogos.Mensajes, [Is].EqualTo({"El nombre de la aventura es: Faro"}))
     End Sub
 End Class
