@@ -116,11 +116,11 @@ Public Class AñadirTopicosYRespuestas
                 'AÑADIDO PARA AVISAR DE TÓPICOS CON EL MISMO NOMBRE
                 Dim comando As OleDbCommand
                 Dim lector As OleDbDataReader
-                ' The duplicate check reads topics from the synonyms table for every PSI and
+                ' The duplicate check reads topics from the topics table for every PSI and
                 ' compares them case-insensitively with UCase. A match only warns, and the message
                 ' shows once per matching row.
                 comando = New OleDbCommand("SELECT * FROM " &
-                    "PSIS_SINONIMOS_TOPICOS", conexion)
+                    "PSIS_TOPICOS_TABULADOS", conexion)
                 lector = comando.ExecuteReader(CommandBehavior.CloseConnection)
                 Dim topico As String
                 Do While lector.Read() = True
@@ -155,6 +155,7 @@ Public Class AñadirTopicosYRespuestas
                 conexion.Close()
                 Me.Close()
             Else
+                conexion.Close()
                 MsgBox("Tienes que escribir un tópico y una respueta para ese tópico")
             End If
 

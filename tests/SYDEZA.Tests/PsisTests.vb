@@ -127,8 +127,10 @@ Public Class PsisTests
     Public Sub LosTopicosSeAñadenModificanYSeLeenAlReabrir()
         Dim m = Dialogos.Ventana()
         Dim ruta = JuegoConPSIs("Otro", "Farero")
+        Dialogos.Mensajes.Clear()
         Topico(m.btn_AÑADIR_TOPICOS, "luz", "Se apagó", "faro")
         Topico(m.btn_AÑADIR_TOPICOS, "mar", "Bravo")
+        Assert.That(Dialogos.Mensajes, [Is].Empty)
         Assert.That(Module2.txtBase, [Is].EqualTo(ruta))
         Assert.That(m.lsb_PSIS_TOPICO.Items, [Is].EqualTo({"luz", "mar"}))
         m.lsb_PSIS_RESPUESTA.SelectedIndex = 1
@@ -139,6 +141,9 @@ Public Class PsisTests
         m.lst_PSIS.SelectedItem = "Farero"
         Assert.That(m.lsb_PSIS_RESPUESTA.Items, [Is].EqualTo({"Se apagó", "En calma"}))
         Assert.That(Leer(ruta, "SELECT PSI || ':' || Topico || ':' || Sinonimo FROM PSIS_SINONIMOS_TOPICOS"), [Is].EqualTo("Farero:luz:faro"))
+        ' A topic already there is added too, with a warning.
+        Topico(m.btn_AÑADIR_TOPICOS, "MAR", "Tranquilo")
+        Assert.That(Dialogos.Mensajes, [Is].EqualTo({"El tópico ya existe en el listado, aún así lo añado..."}))
     End Sub
 
     <Test>
