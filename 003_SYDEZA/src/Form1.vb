@@ -127,7 +127,7 @@ Public Class Form1
 
             Finally
                 'Clear Memory
-                dbConn.Close()
+                If dbConn.State <> ADODB.ObjectStateEnum.adStateClosed Then dbConn.Close()
                 dbConn = Nothing
                 dbCat.ActiveConnection = Nothing
                 dbCat = Nothing
@@ -202,13 +202,21 @@ Public Class Form1
             lbl_RUTA_DEL_GRAFICO.Text = dlgAbrir.SafeFileName
             ' FromFile keeps the image file open while the image is in use, and throws if the file
             ' is not a supported image.
-            PictureBox_GRAFICO_LOCALIDAD.Image = Image.FromFile(ficheroGraficoLocalidad)
+            Try
+                Dim imagenAnterior As Image = PictureBox_GRAFICO_LOCALIDAD.Image
+                PictureBox_GRAFICO_LOCALIDAD.Image = Image.FromFile(ficheroGraficoLocalidad)
+                If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
+            Catch ex As System.Exception
+                MsgBox(ex.Message)
+            End Try
 
         End If
 
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim imagenAnterior As Image = PictureBox_GRAFICO_LOCALIDAD.Image
         PictureBox_GRAFICO_LOCALIDAD.Image = Nothing
+        If imagenAnterior IsNot Nothing Then imagenAnterior.Dispose()
     End Sub
 End Class
