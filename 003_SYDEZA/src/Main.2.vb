@@ -118,12 +118,25 @@ Partial Public Class Main
             cmdActualizar.Dispose()
         Else
             ' The link is written both ways. If room 5 gets NW = 8, then room 8 gets SE = 5.
+            SoltarSalidaInversaAnterior(cnPracticas, "SE", intId)
             Dim cmdActualizar As New OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SE = " & intId & " WHERE ID = " & strValor, cnPracticas)
             Dim readerActualizar As OleDb.OleDbDataReader = cmdActualizar.ExecuteReader(CommandBehavior.SingleRow)
             cmdActualizar.Dispose()
         End If
         mySQL.Dispose()
         cnPracticas.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Before an exit is pointed at another room, the room it led to before, named in
+    ''' ValorAnteriorDelCombo, loses its reverse exit if that exit still leads back here.
+    ''' </summary>
+    Private Sub SoltarSalidaInversaAnterior(Conexion As OleDb.OleDbConnection, Inversa As String, IdActual As Integer)
+        Dim cmdLimpiar As New OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES." & Inversa & " = null WHERE NombreLocalidad = ? AND LOCALIDADES." & Inversa & " = ?", Conexion)
+        cmdLimpiar.Parameters.AddWithValue("?", If(ValorAnteriorDelCombo, ""))
+        cmdLimpiar.Parameters.AddWithValue("?", IdActual)
+        cmdLimpiar.ExecuteNonQuery()
+        cmdLimpiar.Dispose()
     End Sub
 
     Private Sub ToolStripButtonNUEVALOCALIDAD_Click_1(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonNUEVALOCALIDAD.Click
@@ -363,6 +376,7 @@ Partial Public Class Main
             cmdActualizar.Dispose()
         Else
             ' N pairs with S. If room 5 gets N = 8, then room 8 gets S = 5.
+            SoltarSalidaInversaAnterior(cnPracticas, "S", intId)
             Dim cmdActualizar As New OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.S = " & intId & " WHERE ID = " & strValor, cnPracticas)
             Dim readerActualizar As OleDb.OleDbDataReader = cmdActualizar.ExecuteReader(CommandBehavior.SingleRow)
             cmdActualizar.Dispose()
@@ -446,6 +460,7 @@ Partial Public Class Main
             cmdActualizar.Dispose()
         Else
             ' NE pairs with SW. If room 5 gets NE = 8, then room 8 gets SW = 5.
+            SoltarSalidaInversaAnterior(cnPracticas, "SW", intId)
             Dim cmdActualizar As New OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SW = " & intId & " WHERE ID = " & strValor, cnPracticas)
             Dim readerActualizar As OleDb.OleDbDataReader = cmdActualizar.ExecuteReader(CommandBehavior.SingleRow)
             cmdActualizar.Dispose()
@@ -527,6 +542,7 @@ Partial Public Class Main
             cmdActualizar.Dispose()
         Else
             ' W pairs with E. If room 5 gets W = 8, then room 8 gets E = 5.
+            SoltarSalidaInversaAnterior(cnPracticas, "E", intId)
             Dim cmdActualizar As New OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.E = " & intId & " WHERE ID = " & strValor, cnPracticas)
             Dim readerActualizar As OleDb.OleDbDataReader = cmdActualizar.ExecuteReader(CommandBehavior.SingleRow)
             cmdActualizar.Dispose()
@@ -611,6 +627,7 @@ Partial Public Class Main
             cmdActualizar.Dispose()
         Else
             ' entrar pairs with salir. If room 5 gets entrar = 8, then room 8 gets salir = 5.
+            SoltarSalidaInversaAnterior(cnPracticas, "salir", intId)
             Dim cmdActualizar As New OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.salir = " & intId & " WHERE ID = " & strValor, cnPracticas)
             Dim readerActualizar As OleDb.OleDbDataReader = cmdActualizar.ExecuteReader(CommandBehavior.SingleRow)
             cmdActualizar.Dispose()

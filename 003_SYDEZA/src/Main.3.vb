@@ -137,11 +137,11 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
+            SoltarSalidaInversaAnterior(oleConn, "W", cxG)
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.W = " & cxG & " WHERE ID = " & WxE, oleConn)
             ' This sets the reverse link, pointing the chosen room's W back here. Example: txt_ID
-            ' holds 3 and the picked room has ID 7, so row 3 gets E = 7 and row 7 gets W = 3. Only
-            ' the blank branch touches the room shown before the pick. Choosing a different room
-            ' leaves that earlier room's W as it was.
+            ' holds 3 and the picked room has ID 7, so row 3 gets E = 7 and row 7 gets W = 3. The
+            ' room shown before the pick has first lost its W, if that W led back here.
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
             oOrCmd.Dispose()
@@ -265,6 +265,7 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
+            SoltarSalidaInversaAnterior(oleConn, "NE", cxG)
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.NE = " & cxG & " WHERE ID = " & WxE, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -382,6 +383,7 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
+            SoltarSalidaInversaAnterior(oleConn, "N", cxG)
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.N = " & cxG & " WHERE ID = " & WxE, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -499,6 +501,7 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
+            SoltarSalidaInversaAnterior(oleConn, "NW", cxG)
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.NW = " & cxG & " WHERE ID = " & WxE, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -618,6 +621,7 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
+            SoltarSalidaInversaAnterior(oleConn, "entrar", cxG)
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.entrar = " & cxG & " WHERE ID = " & WxE, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -688,6 +692,7 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
+            SoltarSalidaInversaAnterior(oleConn, "bajar", cxG)
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.bajar = " & cxG & " WHERE ID = " & WxE, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -807,6 +812,7 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
+            SoltarSalidaInversaAnterior(oleConn, "subir", cxG)
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.subir = " & cxG & " WHERE ID = " & WxE, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)

@@ -104,18 +104,31 @@ Public Class LocalidadesTests
     Public Sub LasDoceSalidasSeGuardanYSeLeenAlAbrir()
         Dim m = Dialogos.Ventana()
         Dim ruta = JuegoConDosLocalidades()
+        Dialogos.Responder("Cueva")
+        m.ToolStripButtonNUEVALOCALIDAD.PerformClick()
         m.lst_LOCALIDADES.SelectedIndex = 0
         Dim salidas = {m.cbo_NW, m.cbo_N, m.cbo_NE, m.cbo_W, m.cbo_E, m.cbo_SW, m.cbo_S, m.cbo_SE, m.cbo_SUBIR, m.cbo_BAJAR, m.cbo_ENTRAR, m.cbo_SALIR}
+        Dim columnas = "NW || N || NE || W || E || SW || S || SE || Subir || Bajar || Entrar || Salir"
         For Each cbo In salidas
             Dialogos.Disparar(cbo, "DropDown")
-            Assert.That(cbo.Items, [Is].EqualTo({"", "Playa", "Faro"}), cbo.Name)
+            Assert.That(cbo.Items, [Is].EqualTo({"", "Playa", "Faro", "Cueva"}), cbo.Name)
             cbo.SelectedIndex = 2
             Dialogos.Disparar(cbo, "SelectionChangeCommitted")
         Next
-        Assert.That(Localidad(ruta, "NW || N || NE || W || E || SW || S || SE || Subir || Bajar || Entrar || Salir", "Playa"), [Is].EqualTo("222222222222"))
+        Assert.That(Localidad(ruta, columnas, "Playa"), [Is].EqualTo("222222222222"))
+        Assert.That(Localidad(ruta, columnas, "Faro"), [Is].EqualTo("111111111111"))
+
+        ' Each exit moved on to Cueva: Faro no longer leads back to Playa, Cueva does.
+        For Each cbo In salidas
+            Dialogos.Disparar(cbo, "DropDown")
+            cbo.SelectedIndex = 3
+            Dialogos.Disparar(cbo, "SelectionChangeCommitted")
+        Next
+        Assert.That(Localidad(ruta, "count(coalesce(NW, N, NE, W, E, SW, S, SE, Subir, Bajar, Entrar, Salir))", "Faro"), [Is].EqualTo(0))
+        Assert.That(Localidad(ruta, columnas, "Cueva"), [Is].EqualTo("111111111111"))
 
         Dialogos.Abrir(ruta)
-        Assert.That(salidas.Select(Function(c) c.Text), [Is].All.EqualTo("Faro"))
+        Assert.That(salidas.Select(Function(c) c.Text), [Is].All.EqualTo("Cueva"))
     End Sub
 
     <Test>
