@@ -595,10 +595,14 @@ Partial Public Class Main
         Cmd.Parameters.AddWithValue("@valor", txt_Objeto_Capacidad_De_Carga.Text)
         Cmd.Parameters.AddWithValue("@nombre", txt_Nombre_Objeto.Text)
 
-        Dim Datos As OleDbDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
-        Cmd.Dispose()
-
-        Conexion.Close()
+        Try
+            Dim Datos As OleDbDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
+        Catch ex As OleDbException
+            MsgBox(ex.Message)
+        Finally
+            Cmd.Dispose()
+            Conexion.Close()
+        End Try
 
     End Sub
 
@@ -622,12 +626,13 @@ Partial Public Class Main
         ' Locations flagged as doors are listed first.
         Dim Cmd As New OleDbCommand("SELECT * FROM LOCALIDADES WHERE PUERTA = " & True, Conexion)
 
-        Dim Datos As OleDbDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
+        Dim Datos As OleDbDataReader = Cmd.ExecuteReader()
         cbo_PUERTA_CON_LLAVE.Items.Clear()
 
         Do While Datos.Read()
             cbo_PUERTA_CON_LLAVE.Items.Add(Datos.Item("NombreLocalidad").ToString)
         Loop
+        Datos.Close()
 
         ' Containers from OBJETOS are appended after the doors. Only names are listed, so a
         ' location and a container with the same name appear as two identical entries.
@@ -637,6 +642,8 @@ Partial Public Class Main
         Do While ObjetoQueAbrir_Datos.Read()
             cbo_PUERTA_CON_LLAVE.Items.Add(ObjetoQueAbrir_Datos.Item("Nombre").ToString)
         Loop
+        ObjetoQueAbrir_Datos.Close()
+        Cmd_Cofres.Dispose()
 
         Cmd.Dispose()
         Conexion.Close()
