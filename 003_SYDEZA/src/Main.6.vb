@@ -17,22 +17,25 @@ Partial Public Class Main
         A = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase
         cnn = New OleDb.OleDbConnection(A)
         ' If the file cannot be opened, Open throws and the field is not saved.
-        cnn.Open()
-        ' The WHERE clause matches on the object name. If no row has that name, nothing changes
-        ' and no error is raised. If several rows share the name, all of them get the new text.
-        cmd = New OleDb.OleDbCommand("UPDATE OBJETOS SET OBJETOS.Objeto_Instead_Mirar_Debajo = ? WHERE OBJETOS.nombre = ?", cnn)
-        ' OleDb binds ? placeholders by position, not by name, so "@valor" and "@nombre" are only
-        ' labels. The value must be added before the object name, in the same order as the
-        ' placeholders in the SQL. The same rule holds in every handler below.
-        cmd.Parameters.AddWithValue("@valor", txt_Objeto_Instead_Looking_Under.Text)
-        ' The object is identified by the name currently in txt_Nombre_Objeto. If that box holds
-        ' another object's name, that object's row is the one updated.
-        cmd.Parameters.AddWithValue("@nombre", txt_Nombre_Objeto.Text)
-        ' ExecuteReader is what runs the UPDATE. It returns no rows. With CloseConnection, closing
-        ' that reader would also close cnn.
-        rd = cmd.ExecuteReader(CommandBehavior.CloseConnection)
-        cmd.Dispose()
-        cnn.Close()
+        Try
+            cnn.Open()
+            ' The WHERE clause matches on the object name. If no row has that name, nothing changes
+            ' and no error is raised. If several rows share the name, all of them get the new text.
+            cmd = New OleDb.OleDbCommand("UPDATE OBJETOS SET OBJETOS.Objeto_Instead_Mirar_Debajo = ? WHERE OBJETOS.nombre = ?", cnn)
+            ' OleDb binds ? placeholders by position, not by name, so "@valor" and "@nombre" are only
+            ' labels. The value must be added before the object name, in the same order as the
+            ' placeholders in the SQL. The same rule holds in every handler below.
+            cmd.Parameters.AddWithValue("@valor", txt_Objeto_Instead_Looking_Under.Text)
+            ' The object is identified by the name currently in txt_Nombre_Objeto. If that box holds
+            ' another object's name, that object's row is the one updated.
+            cmd.Parameters.AddWithValue("@nombre", txt_Nombre_Objeto.Text)
+            ' ExecuteReader is what runs the UPDATE. It returns no rows. With CloseConnection, closing
+            ' that reader would also close cnn.
+            rd = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+        Finally
+            If cmd IsNot Nothing Then cmd.Dispose()
+            cnn.Close()
+        End Try
     End Sub
 
     ''' <summary>
