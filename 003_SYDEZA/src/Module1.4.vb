@@ -41,7 +41,7 @@ Partial Module Module1
 
         'EL NOMBRE IMPRESO DEL PSI
         If Main.txt_PSI_NOMBRE_IMPRESO.Text <> "" Then
-            Propiedades_Psis = Propiedades_Psis & "The printed name is " & Chr(34) & Main.txt_PSI_NOMBRE_IMPRESO.Text & Chr(34) & "." & vbLf
+            Propiedades_Psis = Propiedades_Psis & "The printed name is " & Chr(34) & Replace(Main.txt_PSI_NOMBRE_IMPRESO.Text, """", "'") & Chr(34) & "." & vbLf
         End If
 
         'LA APARIENCIA INICIAL DEL PSI

@@ -48,7 +48,7 @@ Partial Module Module1
             End If
             ''DESCRIPCIÓN DEL NOMBRE IMPRESO DEL PSI
             If Main.txt_PSI_NOMBRE_IMPRESO.Text <> "" Then
-                Propiedades_Psis &= "The printed name is """ + Main.txt_PSI_NOMBRE_IMPRESO.Text + """" + "." & vbLf
+                Propiedades_Psis &= "The printed name is """ + Replace(Main.txt_PSI_NOMBRE_IMPRESO.Text, """", "'") + """" + "." & vbLf
             End If
             ''DESCRIPCIÓN DE LA APARIENCIA INICIAL DEL PSI
             If Main.txt_PSI_APARIENCIA_INICIAL.Text <> "" Then

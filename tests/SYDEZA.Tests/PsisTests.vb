@@ -312,13 +312,16 @@ Public Class PsisTests
         JuegoConPSIs("Farero", "Vigía")
         Topico(m.btn_AÑADIR_TOPICOS, "mar", "En calma")
         m.lst_PSIS.SelectedIndex = 0
+        m.txt_PSI_NOMBRE_IMPRESO.Text = "el ""viejo"" farero"
+        Dialogos.Disparar(m.txt_PSI_NOMBRE_IMPRESO, "LostFocus")
         m.txt_PSI_OBJETO_QUE_SE_LE_DA.Text = "moneda"
         m.chk_PSI_DAR_OBJETO.Checked = True
+        Dim impreso = "The printed name is ""el 'viejo' farero""."
         Dim texto = Listado(m.Button11)
-        Assert.That(texto, [Does].Contain("PROPIEDADES DEL PSI: Farero").And.Contain("Instead of giving moneda to Farero"))
+        Assert.That(texto, [Does].Contain("PROPIEDADES DEL PSI: Farero").And.Contain("Instead of giving moneda to Farero").And.Contain(impreso))
         m.chk_PSI_DAR_OBJETO.Checked = False
         texto = Listado(m.ToolStripButton19)
-        Assert.That(texto, [Does].Contain("PROPIEDADES DEL PSI: Farero").And.Contain("""mar"" or ""MAR""").And.Contain("PROPIEDADES DEL PSI: Vigía"))
+        Assert.That(texto, [Does].Contain("PROPIEDADES DEL PSI: Farero").And.Contain("""mar"" or ""MAR""").And.Contain("PROPIEDADES DEL PSI: Vigía").And.Contain(impreso))
     End Sub
 
 End Class
