@@ -131,19 +131,19 @@ Partial Module Module1
 
         'aperturable
         If (Main.chk_Objeto_Aperturable.Checked = True) Then
-            Propiedades_del_Objeto = Propiedades_del_Objeto & Main.txt_Nombre_Objeto.Text & " is a openable." & Chr(10)
+            Propiedades_del_Objeto = Propiedades_del_Objeto & Main.txt_Nombre_Objeto.Text & " is openable." & Chr(10)
         Else
         End If
 
         'cerrado
         If (Main.chk_Objeto_Cerrado.Checked = True) Then
-            Propiedades_del_Objeto = Propiedades_del_Objeto & Main.txt_Nombre_Objeto.Text & " is a closed." & Chr(10)
+            Propiedades_del_Objeto = Propiedades_del_Objeto & Main.txt_Nombre_Objeto.Text & " is closed." & Chr(10)
         Else
         End If
 
         'cerradoconllave
         If (Main.chk_Objeto_Cerrado_Con_llave.Checked = True) Then
-            Propiedades_del_Objeto = Propiedades_del_Objeto & Main.txt_Nombre_Objeto.Text & " is a locked." & Chr(10)
+            Propiedades_del_Objeto = Propiedades_del_Objeto & Main.txt_Nombre_Objeto.Text & " is locked." & Chr(10)
         Else
         End If
 

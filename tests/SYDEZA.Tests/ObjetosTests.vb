@@ -204,6 +204,9 @@ Public Class ObjetosTests
         Dim ruta = JuegoConObjetos("linterna")
         m.cbo_ARTICULO.SelectedItem = "una"
         m.chk_Objeto_Luminoso.Checked = True
+        For Each casilla In {m.chk_Objeto_Aperturable, m.chk_Objeto_Cerrado, m.chk_Objeto_Cerrado_Con_llave}
+            casilla.Checked = True
+        Next
         m.cbo_LOCALIZACION_OBJETO.Text = "aquí"
         m.txt_Objeto_Instead_Taking.Text = "Pesa"
         For Each generar As Button In {m.btn_Ver_Texto, m.Button9, m.Button10}
@@ -214,6 +217,7 @@ Public Class ObjetosTests
                                      End Sub, Action(Of Form)))
             Dialogos.Disparar(generar, "Click")
             Assert.That(texto, [Does].Contain("A linterna is here.").And.Contain("linterna is lit.").And.Contain("Instead of taking linterna, say ""Pesa""."))
+            Assert.That(texto, [Does].Contain("linterna is openable.").And.Contain("linterna is closed.").And.Contain("linterna is locked."))
         Next
     End Sub
 
