@@ -7,8 +7,19 @@ Imports Mono.Data.Sqlite
 
 Namespace Global.ADODB
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
     Public Class Connection
         Friend Ruta As String
+
+        Public ReadOnly Property State As Integer
+            Get
+                Return If(Ruta Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
 
         Public Sub Open(ConnectionString As String)
             Dim ruta = Global.System.Data.OleDb.OleDbConnection.RutaDe(ConnectionString)

@@ -32,11 +32,11 @@ Partial Public Class Main
     End Function
 
     Private Sub txt_Título_De_La_Aventura_LostFocus(sender As Object, e As EventArgs) Handles txt_Título_De_La_Aventura.LostFocus
-        GuardarEnInicio("NombreDelJuego", QuitarComillas(txt_Título_De_La_Aventura))
+        GuardarEnInicio("NombreDelJuego", Strings.Left(QuitarComillas(txt_Título_De_La_Aventura), 50))
     End Sub
 
     Private Sub txt_Autor_De_La_Aventura_LostFocus(sender As Object, e As EventArgs) Handles txt_Autor_De_La_Aventura.LostFocus
-        GuardarEnInicio("Autor", QuitarComillas(txt_Autor_De_La_Aventura))
+        GuardarEnInicio("Autor", Strings.Left(QuitarComillas(txt_Autor_De_La_Aventura), 50))
     End Sub
 
     Private Sub txt_Trama_de_la_historia_LostFocus(sender As Object, e As EventArgs) Handles txt_Trama_de_la_historia.LostFocus

@@ -499,7 +499,7 @@ Partial Module Module2
                     objTablaPSIS_SINONIMOS_TOPICOS.Columns.Append("Topico", ADOX.DataTypeEnum.adVarWChar, 255)
                     objTablaPSIS_SINONIMOS_TOPICOS.Columns("Topico").Attributes = ADOX.ColumnAttributesEnum.adColNullable
                     objTablaPSIS_SINONIMOS_TOPICOS.Columns.Append("Sinonimo", ADOX.DataTypeEnum.adVarWChar, 255)
-                    objTablaPSIS_SINONIMOS_TOPICOS.Columns("Topico").Attributes = ADOX.ColumnAttributesEnum.adColNullable
+                    objTablaPSIS_SINONIMOS_TOPICOS.Columns("Sinonimo").Attributes = ADOX.ColumnAttributesEnum.adColNullable
 
                     objCat.Tables.Append(objTablaPSIS_SINONIMOS_TOPICOS)
 
@@ -585,11 +585,12 @@ Partial Module Module2
 
 
                 Catch ex As System.Runtime.InteropServices.COMException
-
+                    MsgBox(ex.Message)
+                    Exit Sub
                 Catch ex2 As Exception
                     MsgBox(ex2.Message & vbCrLf & ex2.StackTrace)
                 Finally
-                    objConexion.Close()
+                    If objConexion.State = ADODB.ObjectStateEnum.adStateOpen Then objConexion.Close()
                     objConexion = Nothing
                     objCat.ActiveConnection = Nothing
                     objCat = Nothing
@@ -779,7 +780,7 @@ Partial Module Module2
 
 
                 ' As with the replies, the Ids follow this execution order. 'Pista' and 'Pistas'
-                ' run last, so in a fresh table they get Ids 42 and 43, after the 41 rows run
+                ' run last, so in a fresh table they get Ids 44 and 45, after the 43 rows run
                 ' before them.
                 Dim reader2000 As OleDbDataReader = InsertaSinonimoRespuestaPredefinida1.ExecuteReader(CommandBehavior.CloseConnection)
                 Dim reader2001 As OleDbDataReader = InsertaSinonimoRespuestaPredefinida2.ExecuteReader(CommandBehavior.CloseConnection)
@@ -812,6 +813,8 @@ Partial Module Module2
                 Dim reader20201 As OleDbDataReader = InsertaSinonimoRespuestaPredefinida55555555.ExecuteReader(CommandBehavior.CloseConnection)
 
                 Dim reader2021 As OleDbDataReader = InsertaSinonimoRespuestaPredefinida6.ExecuteReader(CommandBehavior.CloseConnection)
+                Dim reader2022 As OleDbDataReader = InsertaSinonimoRespuestaPredefinida7.ExecuteReader(CommandBehavior.CloseConnection)
+                Dim reader2023 As OleDbDataReader = InsertaSinonimoRespuestaPredefinida77.ExecuteReader(CommandBehavior.CloseConnection)
 
                 Dim reader2024 As OleDbDataReader = InsertaSinonimoRespuestaPredefinida25.ExecuteReader(CommandBehavior.CloseConnection)
                 Dim reader2025 As OleDbDataReader = InsertaSinonimoRespuestaPredefinida26.ExecuteReader(CommandBehavior.CloseConnection)
@@ -928,9 +931,9 @@ Partial Module Module2
                 Dim InsertaLaLineaDeEstado1 As New OleDbCommand("INSERT INTO INICIO(NombreDelJuego,Autor)Values(?,?)", cn)
                 ' This is the single INICIO row, and CargarLaBaseDeDatos reads only the first row
                 ' of that table. NombreDelJuego and Autor are 50-character columns, so a longer
-                ' title or author does not fit.
-                InsertaLaLineaDeEstado1.Parameters.AddWithValue("@NombreDelJuego", NombreFicheroJhi)
-                InsertaLaLineaDeEstado1.Parameters.AddWithValue("@Autor", NombreDelAutor)
+                ' title or author is cut to fit.
+                InsertaLaLineaDeEstado1.Parameters.AddWithValue("@NombreDelJuego", Left(NombreFicheroJhi, 50))
+                InsertaLaLineaDeEstado1.Parameters.AddWithValue("@Autor", Left(NombreDelAutor, 50))
                 Dim reader1000 As OleDbDataReader = InsertaLaLineaDeEstado1.ExecuteReader(CommandBehavior.CloseConnection)
                 InsertaLaLineaDeEstado1.Dispose()
                 InsertaRespuestaPredefinida1.Dispose()
@@ -1095,6 +1098,11 @@ Partial Module Module2
         Else
             Main.lst_PSIS.SelectedIndex = 0
         End If
+        readerObjetos.Close()
+        readerLocalidades.Close()
+        readerObjetos1.Close()
+        readerPSIS.Close()
+        cn.Close()
         '*****************************************************************************************************************
         Main.TabControl1.Visible = True
 

@@ -199,6 +199,7 @@ Public Class PsisTests
         Assert.That(m.lsb_PSIS_TOPICO.Items, [Is].EqualTo({"Hola"}))
         Assert.That(Leer(ruta, "SELECT PSI || ':' || Topico || ':' || Respuesta FROM PSIS_TOPICOS_TABULADOS"), [Is].EqualTo("Farero:Hola:Hola, forastero"))
         Assert.That(Leer(ruta, "SELECT COUNT(*) FROM PSIS_SINONIMOS_RESPUESTAS_PREDEFINIDAS WHERE Topico = 'Hola' AND Sinonimo = 'Buenas'"), [Is].EqualTo("1"))
+        Assert.That(Leer(ruta, "SELECT group_concat(Sinonimo, '|') FROM PSIS_SINONIMOS_RESPUESTAS_PREDEFINIDAS WHERE Topico = 'Te odio'"), [Is].EqualTo("Ojalá te mueras.|Ojala te mueras."))
         ' The topic's synonyms, seeded and added, come with it into the PSI's text.
         Assert.That(Listado(m.Button13), [Does].Contain(" or ""Qué tal""").And.Contain(" or ""Buenas"""))
 
