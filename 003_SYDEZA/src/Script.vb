@@ -43,9 +43,9 @@ Public Class Script
         lbl_ESPAÑOL.Text = ComboBox1.Text
         Select Case ComboBox1.Text
             Case "Cuando el juego empieza"
-                lbl_INGLES.Text = "When de play begin"
+                lbl_INGLES.Text = "When play begins"
             Case "Cuando el juego termina"
-                lbl_INGLES.Text = "When the play ends"
+                lbl_INGLES.Text = "When play ends"
         End Select
 
     End Sub
@@ -109,21 +109,21 @@ Public Class Script
                 lbl_MENSAJE.Visible = True
                 lbl_MENSAJE.Text = "Terminar el juego"
                 cbo_LOCALIDADES.Visible = False
-                cbo_OBJETOS.Visible = True
+                cbo_OBJETOS.Visible = False
                 cbo_SOUND.Visible = False
             Case "Termina el juego ganando"
                 rtxt_di.Visible = False
                 lbl_MENSAJE.Visible = True
                 lbl_MENSAJE.Text = "Terminar el juego ganando"
                 cbo_LOCALIDADES.Visible = False
-                cbo_OBJETOS.Visible = True
+                cbo_OBJETOS.Visible = False
                 cbo_SOUND.Visible = False
             Case "Termina el juego perdiendo"
                 rtxt_di.Visible = False
                 lbl_MENSAJE.Visible = True
                 lbl_MENSAJE.Text = "Terminar el juego perdiendo"
                 cbo_LOCALIDADES.Visible = False
-                cbo_OBJETOS.Visible = True
+                cbo_OBJETOS.Visible = False
                 cbo_SOUND.Visible = False
             Case "Da un objeto al jugador"
                 rtxt_di.Visible = False
@@ -206,6 +206,8 @@ Public Class Script
                 lsb_SCRIPT.Items.Add("End the game")
             Case "Terminar el juego ganando"
                 lsb_SCRIPT.Items.Add("End the game in victory")
+            Case "Terminar el juego perdiendo"
+                lsb_SCRIPT.Items.Add("End the game in death")
             Case "Da el objeto al jugador"
                 If cbo_OBJETOS.Text <> "" Then
                     lsb_SCRIPT.Items.Add("Now " & cbo_OBJETOS.Text & " is carried by the player")

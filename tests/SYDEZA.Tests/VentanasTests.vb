@@ -159,12 +159,15 @@ Public Class VentanasTests
                       s.tvwSCRIPT.SelectedNode = s.tvwSCRIPT.Nodes(0).Nodes(0)
                       s.rtxt_di.Text = "Hola"
                       s.Button1.PerformClick()
-                      s.tvwSCRIPT.SelectedNode = s.tvwSCRIPT.Nodes(1).Nodes(1)
-                      s.Button1.PerformClick()
+                      For Each fin In s.tvwSCRIPT.Nodes(1).Nodes.Cast(Of TreeNode).Skip(1)
+                          s.tvwSCRIPT.SelectedNode = fin
+                          s.Button1.PerformClick()
+                          lista.Add(s.cbo_OBJETOS.Visible.ToString())
+                      Next
                       lista.AddRange(s.lsb_SCRIPT.Items.Cast(Of String))
                   End Sub)
         Dialogos.Disparar(m.btn_SCRIPT, "Click")
-        Assert.That(lista, [Is].EqualTo({"Say ""Hola""", "End the game"}))
+        Assert.That(lista, [Is].EqualTo({"False", "False", "False", "Say ""Hola""", "End the game", "End the game in victory", "End the game in death"}))
     End Sub
 
     <Test>
