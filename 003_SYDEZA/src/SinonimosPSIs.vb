@@ -35,15 +35,18 @@ Public Class SinonimosPSIs
             lsb_SINONIMOS_PSIS.SelectedIndex = lsb_SINONIMOS_PSIS.FindStringExact(NombreNuevoSinonimo)
 
             Dim Conexion As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + txtBase
-            Dim Cnn As New OleDbConnection(Conexion)
-            Cnn.Open()
+            Using Cnn As New OleDbConnection(Conexion)
+                Cnn.Open()
 
-            Dim CMD As New OleDb.OleDbCommand("INSERT INTO SINONIMOS_PSI (psi, sinonimo) values (?, ?)", Cnn)
-            CMD.Parameters.AddWithValue("psi", txt_SINONIMOS_PSIS.Text & "")
-            CMD.Parameters.AddWithValue("sinonimo", NombreNuevoSinonimo)
-            Dim RD As OleDbDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
-            CMD.Dispose()
-            Cnn.Close()
+                Using CMD As New OleDb.OleDbCommand("INSERT INTO SINONIMOS_PSI (psi, sinonimo) values (?, ?)", Cnn)
+                    CMD.Parameters.AddWithValue("psi", txt_SINONIMOS_PSIS.Text & "")
+                    CMD.Parameters.AddWithValue("sinonimo", NombreNuevoSinonimo)
+                    Using RD As OleDbDataReader = CMD.ExecuteReader(CommandBehavior.CloseConnection)
+                    End Using
+                    CMD.Dispose()
+                End Using
+                Cnn.Close()
+            End Using
         End If
 
     End Sub
@@ -51,21 +54,24 @@ Public Class SinonimosPSIs
     Private Sub btn_SINONIMOS_Eliminar_Topicos_psis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_SINONIMOS_Eliminar_psis.Click
 
         Dim Conexion As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" + txtBase
-        Dim Cnn As New OleDbConnection(Conexion)
-        Cnn.Open()
+        Using Cnn As New OleDbConnection(Conexion)
+            Cnn.Open()
 
-        ' OleDb binds ? parameters by position, not by name, so the Add calls must follow the
-        ' order in the SQL: synonym first here, provider first in the insert.
-        Dim cmd As New OleDbCommand("DELETE FROM SINONIMOS_PSI WHERE SINONIMOS_PSI." & "sinonimo= ?" & " and " & "SINONIMOS_PSI.psi= ?", Cnn)
-        cmd.Parameters.AddWithValue("sinonimo", lsb_SINONIMOS_PSIS.SelectedItem & "")
-        cmd.Parameters.AddWithValue("psi", txt_SINONIMOS_PSIS.Text & "")
-        Dim rd As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            ' OleDb binds ? parameters by position, not by name, so the Add calls must follow the
+            ' order in the SQL: synonym first here, provider first in the insert.
+            Using cmd As New OleDbCommand("DELETE FROM SINONIMOS_PSI WHERE SINONIMOS_PSI." & "sinonimo= ?" & " and " & "SINONIMOS_PSI.psi= ?", Cnn)
+                cmd.Parameters.AddWithValue("sinonimo", lsb_SINONIMOS_PSIS.SelectedItem & "")
+                cmd.Parameters.AddWithValue("psi", txt_SINONIMOS_PSIS.Text & "")
+                Using rd As OleDbDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+                End Using
 
 
-        lsb_SINONIMOS_PSIS.Items.Remove(lsb_SINONIMOS_PSIS.SelectedItem)
+                lsb_SINONIMOS_PSIS.Items.Remove(lsb_SINONIMOS_PSIS.SelectedItem)
 
-        cmd.Dispose()
-        Cnn.Close()
+                cmd.Dispose()
+            End Using
+            Cnn.Close()
+        End Using
 
         lsb_SINONIMOS_PSIS.Items.Remove(lsb_SINONIMOS_PSIS.SelectedItem)
     End Sub
