@@ -67,9 +67,9 @@ Partial Public Class Main
     ''' room. Both run on the same connection, forward first and reverse second.
     ''' </summary>
     Private Sub cbo_E_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_E.SelectionChangeCommitted
-        Dim cxG As Integer
-        Dim WxE As String
-        Dim NuevA As String
+        Dim intId As Integer
+        Dim strValor As String
+        Dim strNuevoValor As String
         Dim Celda As String
         '
         Dim oleConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase)
@@ -78,11 +78,11 @@ Partial Public Class Main
         oleConn.Open()
 
         'consulta el ID del nobre que fue seleccionado en el combo
-        NuevA = cbo_E.SelectedItem.ToString()
+        strNuevoValor = cbo_E.SelectedItem.ToString()
         ' The picked name is passed as a parameter, so a name containing quotes needs no escaping
         ' in this lookup.
         Dim OleCmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM LOCALIDADES WHERE NOMBRELOCALIDAD = ?", oleConn)
-        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", NuevA)
+        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", strNuevoValor)
         Dim ResultadoConsulta As OleDbDataReader
         'EJECUTA EL COMANDO SQL en el ODB
         ResultadoConsulta = OleCmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -97,24 +97,24 @@ Partial Public Class Main
 
         End While
 
-        ' WxE goes into the UPDATE text unquoted, both as the stored value and in WHERE ID =.
+        ' strValor goes into the UPDATE text unquoted, both as the stored value and in WHERE ID =.
         ' Column 0 must therefore hold a numeric ID.
-        WxE = Celda
+        strValor = Celda
         ' txt_ID.Text is converted to Integer implicitly. Empty or non-numeric text throws
         ' InvalidCastException before either UPDATE runs.
-        cxG = txt_ID.Text
+        intId = txt_ID.Text
 
-        ' A blank pick, or a name with no row, leaves WxE as "". That unlinks the direction: this
+        ' A blank pick, or a name with no row, leaves strValor as "". That unlinks the direction: this
         ' room's E becomes NULL and the room named by ValorAnteriorDelCombo loses its W.
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.E = null WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.E = null WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.E = " & WxE & " WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.E = " & strValor & " WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
@@ -123,7 +123,7 @@ Partial Public Class Main
 
         '  BORRA ANTERIOR
 
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.W = null WHERE NombreLocalidad = ?", oleConn)
             ' The previous link is found by name, not by ID. ValorAnteriorDelCombo is one field
@@ -137,8 +137,8 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            SoltarSalidaInversaAnterior(oleConn, "W", cxG)
-            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.W = " & cxG & " WHERE ID = " & WxE, oleConn)
+            SoltarSalidaInversaAnterior(oleConn, "W", intId)
+            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.W = " & intId & " WHERE ID = " & strValor, oleConn)
             ' This sets the reverse link, pointing the chosen room's W back here. Example: txt_ID
             ' holds 3 and the picked room has ID 7, so row 3 gets E = 7 and row 7 gets W = 3. The
             ' room shown before the pick has first lost its W, if that W led back here.
@@ -208,9 +208,9 @@ Partial Public Class Main
     ''' </summary>
     Private Sub cbo_SW_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_SW.SelectionChangeCommitted
 
-        Dim cxG As Integer
-        Dim WxE As String
-        Dim NuevA As String
+        Dim intId As Integer
+        Dim strValor As String
+        Dim strNuevoValor As String
         Dim Celda As String
 
         Dim oleConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase)
@@ -219,9 +219,9 @@ Partial Public Class Main
         oleConn.Open()
 
         'consulta el ID del nobre que fue seleccionado en el combo
-        NuevA = cbo_SW.SelectedItem.ToString()
+        strNuevoValor = cbo_SW.SelectedItem.ToString()
         Dim OleCmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM LOCALIDADES WHERE NOMBRELOCALIDAD = ?", oleConn)
-        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", NuevA)
+        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", strNuevoValor)
         Dim ResultadoConsulta As OleDbDataReader
         'EJECUTA EL COMANDO SQL en el ODB
         ResultadoConsulta = OleCmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -234,18 +234,18 @@ Partial Public Class Main
 
         End While
 
-        WxE = Celda
-        cxG = txt_ID.Text
+        strValor = Celda
+        intId = txt_ID.Text
 
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SW = null WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SW = null WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SW = " & WxE & " WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SW = " & strValor & " WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
@@ -253,7 +253,7 @@ Partial Public Class Main
         End If
 
         '  BORRA ANTERIOR
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.NE = null WHERE NombreLocalidad = ?", oleConn)
             ' ValorAnteriorDelCombo is set only when a list opens. A pick made with the keyboard
@@ -265,8 +265,8 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            SoltarSalidaInversaAnterior(oleConn, "NE", cxG)
-            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.NE = " & cxG & " WHERE ID = " & WxE, oleConn)
+            SoltarSalidaInversaAnterior(oleConn, "NE", intId)
+            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.NE = " & intId & " WHERE ID = " & strValor, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
             oOrCmd.Dispose()
@@ -329,9 +329,9 @@ Partial Public Class Main
     ''' </summary>
     Private Sub cbo_S_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_S.SelectionChangeCommitted
         'ACTUALIZACION DIAGONAL N-S
-        Dim cxG As Integer
-        Dim WxE As String
-        Dim NuevA As String
+        Dim intId As Integer
+        Dim strValor As String
+        Dim strNuevoValor As String
         Dim Celda As String
 
         Dim oleConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase)
@@ -340,9 +340,9 @@ Partial Public Class Main
         oleConn.Open()
 
         'consulta el ID del nobre que fue seleccionado en el combo
-        NuevA = cbo_S.SelectedItem.ToString()
+        strNuevoValor = cbo_S.SelectedItem.ToString()
         Dim OleCmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM LOCALIDADES WHERE NOMBRELOCALIDAD = ?", oleConn)
-        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", NuevA)
+        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", strNuevoValor)
         Dim ResultadoConsulta As OleDbDataReader
         'EJECUTA EL COMANDO SQL en el ODB
         ResultadoConsulta = OleCmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -355,18 +355,18 @@ Partial Public Class Main
 
         End While
 
-        WxE = Celda
-        cxG = txt_ID.Text
+        strValor = Celda
+        intId = txt_ID.Text
 
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.S = null WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.S = null WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.S = " & WxE & " WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.S = " & strValor & " WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
@@ -374,7 +374,7 @@ Partial Public Class Main
         End If
 
         '  BORRA ANTERIOR
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.N = null WHERE NombreLocalidad = ?", oleConn)
             oOrCmd.Parameters.AddWithValue("@NombreLocalidad", If(ValorAnteriorDelCombo, ""))
@@ -383,8 +383,8 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            SoltarSalidaInversaAnterior(oleConn, "N", cxG)
-            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.N = " & cxG & " WHERE ID = " & WxE, oleConn)
+            SoltarSalidaInversaAnterior(oleConn, "N", intId)
+            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.N = " & intId & " WHERE ID = " & strValor, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
             oOrCmd.Dispose()
@@ -447,9 +447,9 @@ Partial Public Class Main
     ''' and NW in the room named by ValorAnteriorDelCombo.
     ''' </summary>
     Private Sub cbo_SE_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_SE.SelectionChangeCommitted
-        Dim cxG As Integer
-        Dim WxE As String
-        Dim NuevA As String
+        Dim intId As Integer
+        Dim strValor As String
+        Dim strNuevoValor As String
         Dim Celda As String
 
         Dim oleConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase)
@@ -458,9 +458,9 @@ Partial Public Class Main
         oleConn.Open()
 
         'consulta el ID del nobre que fue seleccionado en el combo
-        NuevA = cbo_SE.SelectedItem.ToString()
+        strNuevoValor = cbo_SE.SelectedItem.ToString()
         Dim OleCmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM LOCALIDADES WHERE NOMBRELOCALIDAD = ?", oleConn)
-        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", NuevA)
+        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", strNuevoValor)
         Dim ResultadoConsulta As OleDbDataReader
         'EJECUTA EL COMANDO SQL en el ODB
         ResultadoConsulta = OleCmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -473,18 +473,18 @@ Partial Public Class Main
 
         End While
 
-        WxE = Celda
-        cxG = txt_ID.Text
+        strValor = Celda
+        intId = txt_ID.Text
 
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SE = null WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SE = null WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SE = " & WxE & " WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.SE = " & strValor & " WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
@@ -492,7 +492,7 @@ Partial Public Class Main
         End If
 
         '  BORRA ANTERIOR
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.NW = null WHERE NombreLocalidad = ?", oleConn)
             oOrCmd.Parameters.AddWithValue("@NombreLocalidad", If(ValorAnteriorDelCombo, ""))
@@ -501,8 +501,8 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            SoltarSalidaInversaAnterior(oleConn, "NW", cxG)
-            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.NW = " & cxG & " WHERE ID = " & WxE, oleConn)
+            SoltarSalidaInversaAnterior(oleConn, "NW", intId)
+            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.NW = " & intId & " WHERE ID = " & strValor, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
             oOrCmd.Dispose()
@@ -567,9 +567,9 @@ Partial Public Class Main
     Private Sub cbo_SALIR_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_SALIR.SelectionChangeCommitted
 
         'SALIR
-        Dim cxG As Integer
-        Dim WxE As String
-        Dim NuevA As String
+        Dim intId As Integer
+        Dim strValor As String
+        Dim strNuevoValor As String
         Dim Celda As String
 
         Dim oleConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase)
@@ -578,9 +578,9 @@ Partial Public Class Main
         oleConn.Open()
 
         'consulta el ID del nobre que fue seleccionado en el combo
-        NuevA = cbo_SALIR.SelectedItem.ToString()
+        strNuevoValor = cbo_SALIR.SelectedItem.ToString()
         Dim OleCmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM LOCALIDADES WHERE NOMBRELOCALIDAD = ?", oleConn)
-        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", NuevA)
+        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", strNuevoValor)
         Dim ResultadoConsulta As OleDbDataReader
         'EJECUTA EL COMANDO SQL en el ODB
         ResultadoConsulta = OleCmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -593,18 +593,18 @@ Partial Public Class Main
 
         End While
 
-        WxE = Celda
-        cxG = txt_ID.Text
+        strValor = Celda
+        intId = txt_ID.Text
 
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.salir = null WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.salir = null WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.salir = " & WxE & " WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.salir = " & strValor & " WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
@@ -612,7 +612,7 @@ Partial Public Class Main
         End If
 
         '  BORRA ANTERIOR
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.entrar= null WHERE NombreLocalidad = ?", oleConn)
             oOrCmd.Parameters.AddWithValue("@NombreLocalidad", If(ValorAnteriorDelCombo, ""))
@@ -621,8 +621,8 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            SoltarSalidaInversaAnterior(oleConn, "entrar", cxG)
-            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.entrar = " & cxG & " WHERE ID = " & WxE, oleConn)
+            SoltarSalidaInversaAnterior(oleConn, "entrar", intId)
+            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.entrar = " & intId & " WHERE ID = " & strValor, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
             oOrCmd.Dispose()
@@ -636,11 +636,11 @@ Partial Public Class Main
     'SUBIR
     Private Sub cbo_SUBIR_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_SUBIR.SelectionChangeCommitted
         'SUBIR
-        Dim cxG As Integer
+        Dim intId As Integer
         ' This handler pairs subir in this room with bajar in the chosen room. The BAJAR handler
         ' does the mirror image, so the two columns stay paired whichever combo is used.
-        Dim WxE As String
-        Dim NuevA As String
+        Dim strValor As String
+        Dim strNuevoValor As String
         Dim Celda As String
 
         Dim oleConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase)
@@ -649,9 +649,9 @@ Partial Public Class Main
         oleConn.Open()
 
         'consulta el ID del nobre que fue seleccionado en el combo
-        NuevA = cbo_SUBIR.SelectedItem.ToString()
+        strNuevoValor = cbo_SUBIR.SelectedItem.ToString()
         Dim OleCmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM LOCALIDADES WHERE NOMBRELOCALIDAD = ?", oleConn)
-        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", NuevA)
+        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", strNuevoValor)
         Dim ResultadoConsulta As OleDbDataReader
         'EJECUTA EL COMANDO SQL en el ODB
         ResultadoConsulta = OleCmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -664,18 +664,18 @@ Partial Public Class Main
 
         End While
 
-        WxE = Celda
-        cxG = txt_ID.Text
+        strValor = Celda
+        intId = txt_ID.Text
 
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.subir = null WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.subir = null WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.subir = " & WxE & " WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.subir = " & strValor & " WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
@@ -683,7 +683,7 @@ Partial Public Class Main
         End If
 
         '  BORRA ANTERIOR
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.bajar = null WHERE NombreLocalidad = ?", oleConn)
             oOrCmd.Parameters.AddWithValue("@NombreLocalidad", If(ValorAnteriorDelCombo, ""))
@@ -692,8 +692,8 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            SoltarSalidaInversaAnterior(oleConn, "bajar", cxG)
-            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.bajar = " & cxG & " WHERE ID = " & WxE, oleConn)
+            SoltarSalidaInversaAnterior(oleConn, "bajar", intId)
+            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.bajar = " & intId & " WHERE ID = " & strValor, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
             oOrCmd.Dispose()
@@ -757,9 +757,9 @@ Partial Public Class Main
     ''' handler.
     ''' </summary>
     Private Sub cbo_BAJAR_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_BAJAR.SelectionChangeCommitted
-        Dim cxG As Integer
-        Dim WxE As String
-        Dim NuevA As String
+        Dim intId As Integer
+        Dim strValor As String
+        Dim strNuevoValor As String
         Dim Celda As String
 
         Dim oleConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & txtBase)
@@ -768,9 +768,9 @@ Partial Public Class Main
         oleConn.Open()
 
         'consulta el ID del nobre que fue seleccionado en el combo
-        NuevA = cbo_BAJAR.SelectedItem.ToString()
+        strNuevoValor = cbo_BAJAR.SelectedItem.ToString()
         Dim OleCmd As New System.Data.OleDb.OleDbCommand("SELECT * FROM LOCALIDADES WHERE NOMBRELOCALIDAD = ?", oleConn)
-        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", NuevA)
+        OleCmd.Parameters.AddWithValue("@NOMBRELOCALIDAD", strNuevoValor)
         Dim ResultadoConsulta As OleDbDataReader
         'EJECUTA EL COMANDO SQL en el ODB
         ResultadoConsulta = OleCmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -783,19 +783,19 @@ Partial Public Class Main
 
         End While
 
-        WxE = Celda
-        cxG = txt_ID.Text
+        strValor = Celda
+        intId = txt_ID.Text
 
 
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.bajar = null WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.bajar = null WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.bajar = " & WxE & " WHERE ID = " & cxG, oleConn)
+            Dim orCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.bajar = " & strValor & " WHERE ID = " & intId, oleConn)
             Dim UpdateReader As OleDbDataReader
             UpdateReader = orCmd.ExecuteReader(CommandBehavior.SingleRow)
             orCmd.Dispose()
@@ -803,7 +803,7 @@ Partial Public Class Main
         End If
 
         '  BORRA ANTERIOR
-        If WxE = "" Then
+        If strValor = "" Then
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
             Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.subir = null WHERE NombreLocalidad = ?", oleConn)
             oOrCmd.Parameters.AddWithValue("@NombreLocalidad", If(ValorAnteriorDelCombo, ""))
@@ -812,8 +812,8 @@ Partial Public Class Main
             oOrCmd.Dispose()
         Else
             ' actualiza la base de datos con el valor que se escribió       ACTUALIZA EL DIRECTO E UW 
-            SoltarSalidaInversaAnterior(oleConn, "subir", cxG)
-            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.subir = " & cxG & " WHERE ID = " & WxE, oleConn)
+            SoltarSalidaInversaAnterior(oleConn, "subir", intId)
+            Dim oOrCmd As New System.Data.OleDb.OleDbCommand("UPDATE LOCALIDADES SET LOCALIDADES.subir = " & intId & " WHERE ID = " & strValor, oleConn)
             Dim oUpdateReader As OleDbDataReader
             oUpdateReader = oOrCmd.ExecuteReader(CommandBehavior.SingleRow)
             oOrCmd.Dispose()
