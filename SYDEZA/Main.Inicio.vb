@@ -84,16 +84,25 @@ Partial Public Class Main
 
         If dlgAbrir.ShowDialog() = DialogResult.OK Then
             lbl_RUTA_DEL_GRAFICO_INICIO.Text = dlgAbrir.SafeFileName
-            Try
-                PictureBox_GRAFICO_INICIO.Image = Image.FromFile(dlgAbrir.FileName)
-            Catch ex As System.Exception
-                MsgBox(ex.Message)
-                Exit Sub
-            End Try
+            If Not MostrarGrafico(PictureBox_GRAFICO_INICIO, dlgAbrir.FileName) Then Exit Sub
             GuardarEnInicio("Gráfico", dlgAbrir.SafeFileName)
             GuardarEnInicio("RutaDelGráfico", dlgAbrir.FileName)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Shows the picture file in the box. A file that is no picture is refused with its message,
+    ''' and False tells the caller to save nothing.
+    ''' </summary>
+    Private Function MostrarGrafico(caja As PictureBox, ruta As String) As Boolean
+        Try
+            caja.Image = Image.FromFile(ruta)
+            Return True
+        Catch ex As System.Exception
+            MsgBox(ex.Message)
+            Return False
+        End Try
+    End Function
 
     Private Sub bto_ELIMINAR_GRAFICO_INICIO_Click(sender As Object, e As EventArgs) Handles bto_ELIMINAR_GRAFICO_INICIO.Click
         PictureBox_GRAFICO_INICIO.Image = Nothing

@@ -90,12 +90,7 @@ Partial Public Class Main
             ficheroGraficoLocalidad = dlgAbrir.FileName
 
             lbl_RUTA_DEL_GRAFICO_LOCALIDAD.Text = dlgAbrir.SafeFileName
-            Try
-                PictureBox_GRAFICO_LOCALIDAD.Image = Image.FromFile(ficheroGraficoLocalidad)
-            Catch ex As System.Exception
-                MsgBox(ex.Message)
-                Exit Sub
-            End Try
+            If Not MostrarGrafico(PictureBox_GRAFICO_LOCALIDAD, ficheroGraficoLocalidad) Then Exit Sub
 
             GuardarCampoLocalidad("Gráfico", lbl_RUTA_DEL_GRAFICO_LOCALIDAD.Text)
             GuardarCampoLocalidad("RutaDelGráfico", ficheroGraficoLocalidad)

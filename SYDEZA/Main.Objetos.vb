@@ -109,12 +109,7 @@ Partial Public Class Main
 
         If dlgAbrir.ShowDialog() = DialogResult.OK Then
             lbl_RUTA_DEL_GRAFICO_OBJETOS.Text = dlgAbrir.SafeFileName
-            Try
-                PictureBox_GRAFICO_OBJETOS.Image = Image.FromFile(dlgAbrir.FileName)
-            Catch ex As System.Exception
-                MsgBox(ex.Message)
-                Exit Sub
-            End Try
+            If Not MostrarGrafico(PictureBox_GRAFICO_OBJETOS, dlgAbrir.FileName) Then Exit Sub
 
             GuardarCampoObjeto("GráficoObjeto", lbl_RUTA_DEL_GRAFICO_OBJETOS.Text)
             GuardarCampoObjeto("RutaGráficoObjeto", dlgAbrir.FileName)

@@ -331,12 +331,7 @@ Partial Public Class Main
 
         If dlgAbrir.ShowDialog() = DialogResult.OK Then
             lbl_RUTA_DEL_GRAFICO_PSIs.Text = dlgAbrir.SafeFileName
-            Try
-                PictureBox_GRAFICO_PSIS.Image = Image.FromFile(dlgAbrir.FileName)
-            Catch ex As System.Exception
-                MsgBox(ex.Message)
-                Exit Sub
-            End Try
+            If Not MostrarGrafico(PictureBox_GRAFICO_PSIS, dlgAbrir.FileName) Then Exit Sub
             EjecutarSQLPSI("UPDATE PSIS SET PSIS.GraficoPSI = ?, PSIS.RutaGraficoPSI = ? WHERE PSIS.NombrePSI = ?", lbl_RUTA_DEL_GRAFICO_PSIs.Text, dlgAbrir.FileName, txt_Nombre_PSI.Text)
         End If
     End Sub
