@@ -216,6 +216,18 @@ Public Class Script
                 If cbo_OBJETOS.Text <> "" Then
                     lsb_SCRIPT.Items.Add("Now " & cbo_OBJETOS.Text & " is here")
                 End If
+            Case "Mueve un objeto"
+                If cbo_OBJETOS.Text <> "" Then
+                    lsb_SCRIPT.Items.Add("Move " & cbo_OBJETOS.Text & " to the location")
+                End If
+            Case "Hacer el objeto inaccesible"
+                If cbo_OBJETOS.Text <> "" Then
+                    lsb_SCRIPT.Items.Add("Remove " & cbo_OBJETOS.Text & " from play")
+                End If
+            Case "Hacer el objeto accesible"
+                If cbo_OBJETOS.Text <> "" Then
+                    lsb_SCRIPT.Items.Add("Now " & cbo_OBJETOS.Text & " is in the location")
+                End If
             Case "Tocar un Ogg"
                 If cbo_SOUND.Text <> "" Then
                     lsb_SCRIPT.Items.Add("Play the sound of " & cbo_SOUND.Text)

@@ -164,10 +164,16 @@ Public Class VentanasTests
                           s.Button1.PerformClick()
                           lista.Add(s.cbo_OBJETOS.Visible.ToString())
                       Next
+                      s.cbo_OBJETOS.SelectedIndex = 0
+                      For Each accion In s.tvwSCRIPT.Nodes(2).Nodes.Cast(Of TreeNode).Skip(2)
+                          s.tvwSCRIPT.SelectedNode = accion
+                          s.Button1.PerformClick()
+                      Next
                       lista.AddRange(s.lsb_SCRIPT.Items.Cast(Of String))
                   End Sub)
         Dialogos.Disparar(m.btn_SCRIPT, "Click")
-        Assert.That(lista, [Is].EqualTo({"False", "False", "False", "Say ""Hola""", "End the game", "End the game in victory", "End the game in death"}))
+        Assert.That(lista, [Is].EqualTo({"False", "False", "False", "Say ""Hola""", "End the game", "End the game in victory", "End the game in death",
+                                           "Move Objeto 1 to the location", "Remove Objeto 1 from play", "Now Objeto 1 is in the location"}))
     End Sub
 
     <Test>
