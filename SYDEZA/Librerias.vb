@@ -2,9 +2,10 @@ Imports System.Data
 Imports System.Data.OleDb
 
 ''' <summary>
-''' The game's extensions. ListarPropiedadesIniciales writes every entry of the list as a line of
-''' the game's opening, so each entry is a whole sentence such as "Include Basic Screen Effects by
-''' Emily Short". The list is kept in INICIO.Librerias, one entry per line.
+''' The game's extensions. ListarPropiedadesIniciales writes every checked entry of the list as a
+''' line of the game's opening, so each entry is a whole sentence such as "Include Basic Screen
+''' Effects by Emily Short". The list is kept in INICIO.Librerias, one entry per line; an entry
+''' comes checked when it is added or read.
 ''' </summary>
 Public Class Librerias
 
@@ -23,7 +24,7 @@ Public Class Librerias
             Exit Sub
         End If
 
-        CheckedListBox_LIBRERIAS.Items.Add(NuevaLibreria)
+        CheckedListBox_LIBRERIAS.Items.Add(NuevaLibreria, True)
         GuardarLibrerias()
 
     End Sub
@@ -44,7 +45,7 @@ Public Class Librerias
 
         For Each Libreria As String In Split(TextoLibrerias, vbCrLf)
             If Libreria <> "" Then
-                CheckedListBox_LIBRERIAS.Items.Add(Libreria)
+                CheckedListBox_LIBRERIAS.Items.Add(Libreria, True)
             End If
         Next
 

@@ -27,10 +27,10 @@ Partial Module Module1
 
         ' Seccion librerías
         Propiedades_Iniciales = Propiedades_Iniciales & "    [ === LIBRERÍAS === ]" & vbLf
-        For i = 0 To Librerias.CheckedListBox_LIBRERIAS.Items.Count - 1
-            ' Every entry of the list is written, one per line, each ending in a period so it
-            ' reads as an Inform sentence.
-            Propiedades_Iniciales = Propiedades_Iniciales & Librerias.CheckedListBox_LIBRERIAS.Items(i) & "." & Chr(10)
+        For i = 0 To Librerias.CheckedListBox_LIBRERIAS.CheckedItems.Count - 1
+            ' Every checked entry of the list is written, one per line, each ending in a period so
+            ' it reads as an Inform sentence.
+            Propiedades_Iniciales = Propiedades_Iniciales & Librerias.CheckedListBox_LIBRERIAS.CheckedItems(i) & "." & Chr(10)
         Next
         Propiedades_Iniciales = Propiedades_Iniciales & "    [ === Fin Librerías === ]" & vbLf & vbLf & vbLf
 

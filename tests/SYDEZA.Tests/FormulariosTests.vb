@@ -105,6 +105,7 @@ Public Class FormulariosTests
         librerias.CheckedListBox_LIBRERIAS.Items.Clear()
         Dialogos.Abrir(ruta)
         Assert.That(librerias.CheckedListBox_LIBRERIAS.Items, [Is].EqualTo({"Include Menus by Emily Short"}))
+        Assert.That(librerias.CheckedListBox_LIBRERIAS.CheckedItems, [Is].EqualTo({"Include Menus by Emily Short"}))
         Juego()
         Assert.That(librerias.CheckedListBox_LIBRERIAS.Items, [Is].Empty)
     End Sub

@@ -76,6 +76,9 @@ Public Class InicioTests
                                      f.BeginInvoke(Sub()
                                                        Dialogos.Responder("Include Basic Screen Effects by Emily Short")
                                                        CType(f, Librerias).btn_LIBRERIAS_Añadir.PerformClick()
+                                                       Dialogos.Responder("Include Menus by Emily Short")
+                                                       CType(f, Librerias).btn_LIBRERIAS_Añadir.PerformClick()
+                                                       CType(f, Librerias).CheckedListBox_LIBRERIAS.SetItemChecked(1, False)
                                                        f.Close()
                                                    End Sub)
                                  End Sub, Action(Of Form)))
@@ -88,7 +91,7 @@ Public Class InicioTests
         Dialogos.Disparar(m.btn_Ver_Texto_Opciones_Inicio, "Click")
         Assert.That(texto, [Does].StartWith("""Faro"" by Luis."))
         Assert.That(texto, [Does].Contain("Use full-length room descriptions." & vbLf & "Use no scoring." & vbLf & "Use undo prevention." & vbLf & "    [ === Fin Opciones"))
-        Assert.That(texto, [Does].Contain("Include Basic Screen Effects by Emily Short." & vbLf))
+        Assert.That(texto, [Does].Contain("Include Basic Screen Effects by Emily Short." & vbLf).And.Not.Contain("Menus"))
 
         Dialogos.Mensajes.Clear()
         m.txt_Autor_De_La_Aventura.Text = ""
