@@ -183,6 +183,8 @@ Public Class DarFormato
 
         ' Longer patterns must come before the shorter ones they contain. If "\i" ran before
         ' "\i0", the result would be "[Italic type]0"; "\b0" must likewise come before "\b".
+        rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\b\i0 ", "[Bold type]")
+        rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\b\i0", "[Bold type]")
         rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\i0 ", "[Roman type]")
         rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\i0", "[Roman type]")
         rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\i\b0 ", "[Italic type]")
@@ -191,8 +193,6 @@ Public Class DarFormato
         rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\i", "[Italic type]")
         rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\b0 ", "[Roman type]")
         rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\b0", "[Roman type]")
-        rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\b\i0 ", "[Bold type]")
-        rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\b\i0", "[Bold type]")
         rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\b ", "[Bold type]")
         rtxt_CON_FORMATO_INFORM.Text = Replace(rtxt_CON_FORMATO_INFORM.Text, "\b", "[Bold type]")
         ' The trailer is removed first, and "\par " comes before "\par", so that no closing "\par"
